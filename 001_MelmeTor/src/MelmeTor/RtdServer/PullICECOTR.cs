@@ -1,0 +1,111 @@
+using System;
+using System.Linq;
+using System.Net;
+using System.IO;
+
+namespace MelmeTor.RtdServer
+{
+    class PullICECOTR
+    {
+        /// <summary>
+        /// Returns an empty table with false when the end date is more than 7 days before now,
+        /// otherwise the parsed CSV rows with true.
+        /// </summary>
+        public static Tuple<object[,], bool> pullIce(string field, string startDate, string endDate)
+        {
+            //Pulls COT data from The ICE
+
+            DateTime dateTimeNow; dateTimeNow = new DateTime();
+            dateTimeNow = DateTime.Now;
+            DateTime chartra_startDay0 = Convert.ToDateTime(startDate);
+            DateTime chartra_endDay0 = Convert.ToDateTime(endDate);
+            double dateDiff = (chartra_endDay0 - chartra_startDay0).TotalDays;
+
+            string getThis;
+            int dims1 = 13; //size of how big the array should be, including headings
+            int dims2 = 0;
+
+            //if the diff in dates is more than a week,
+            //take the number of weeks and times by 12
+            if (dateDiff > 7)
+            {
+                // Row count is 12 per whole week in the range plus one heading row, e.g. 20 days
+                // gives 2 weeks and 25 rows.
+                int dimMult = Convert.ToInt32(Math.Floor(dateDiff / 7));
+                dims1 = 12 * dimMult + 1;
+            }
+
+            string chartra_hyperLink = "https://www.theice.com/publicdocs/futures/COTHist2015.csv";
+            object[,] outputData = new object[0, 0];
+
+            //only pull cotr when the end date is within the last week
+            double dateDiff1 = (dateTimeNow - chartra_endDay0).TotalDays;
+            if (dateDiff1 > 7)
+            {
+                return Tuple.Create(outputData, false);
+            }
+
+            // The download and parse run five times; each pass rebuilds outputData, so only the
+            // final pass is returned.
+            for (int pullIteration = 1; pullIteration <= 5; pullIteration++)//tries to pull the cot of by 5 times to make sure it works
+            {
+
+                var siteRequest = (HttpWebRequest)WebRequest.Create(chartra_hyperLink);
+                var siteResponse = (HttpWebResponse)siteRequest.GetResponse();
+                var myStream = siteResponse.GetResponseStream();
+
+                //simple array procedure
+                StreamReader chartra_rdr = new StreamReader(myStream);
+                getThis = chartra_rdr.ReadToEnd();
+                chartra_rdr.Close();
+                myStream.Close();
+
+                //Normalize line breaks to carriage returns
+                getThis = getThis.Replace('\n', '\r');
+                // Empty entries are removed, so blank lines and CRLF pairs do not create empty
+                // rows.
+                string[] rows = getThis.Split(new[] { '\r' }, StringSplitOptions.RemoveEmptyEntries);
+
+
+                dims2 = rows[0].Split(',').Length; //define number of columns
+
+                // Rows beyond the file length raise IndexOutOfRange, since dims1 comes from the
+                // date range, not the file.
+                outputData = new string[dims1, dims2];
+
+                //break them up into the rows and the coloumns of the data table
+                for (int i = 0; i < dims1; i++)
+                {
+                    // On later passes row 0 is skipped, so the heading row of the returned table
+                    // stays null.
+                    if (pullIteration > 1 && i == 0)
+                    {
+                        i = 1;
+                    }
+
+                    string[] columns = rows[i].Split(',');
+
+                    for (int o = 0; o < dims2; o++)
+                    {
+                        // Empty CSV cells are shown as "--" rather than blank strings.
+                        if (columns[o] == "")
+                        {
+                            outputData[i, o] = "--";
+                        }
+                        else
+                        {
+                            outputData[i, o] = columns[o];
+                        }
+
+                    }
+
+                }
+            }
+            if (dims1 > 0 && dims2 > 0)
+            {
+                return Tuple.Create(outputData, true);
+            }
+            else return Tuple.Create(outputData, false);
+        }
+    }
+}
