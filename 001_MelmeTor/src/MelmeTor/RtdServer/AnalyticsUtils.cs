@@ -6,7 +6,7 @@ namespace MelmeTor.RtdServer
     class AnalyticsUtils
     {
         /// <summary>
-        /// Counts weekdays from start to end, start included and end excluded, by mapping Sunday to
+        /// Counts weekdays from start to end, start and end both included, by mapping Sunday to
         /// 7 so Monday..Sunday run 1..7. Mon 2024-style example: Monday to next Wednesday is 9
         /// days, so 1 full week (5) plus Math.Min(3+1,6)-1 = 3, giving 8.
         /// </summary>
