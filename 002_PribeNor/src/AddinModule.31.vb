@@ -243,60 +243,60 @@ Partial Public Class AddinModule
         wb.WebBrowser1.Navigate("https://docs.vendor.example/wiki/display/reference/Excel+Add-in+Templates")
         wb.Show()
     End Sub
-    Private Sub AdxRibbonButton363_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton363_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton363.OnClick
         Dim wb As WebBrowser = New WebBrowser
         wb.WebBrowser1.Navigate("https://docs.vendor.example/wiki/display/reference/Excel+Add-in+User+Guide")
         wb.Show()
     End Sub
-    Private Sub AdxRibbonButton364_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton364_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton364.OnClick
         Dim wb As WebBrowser = New WebBrowser
         wb.WebBrowser1.Navigate("https://www.vendor.example/excel")
         wb.Show()
     End Sub
-    Private Sub AdxRibbonButton365_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton365_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton365.OnClick
         Dim wb As WebBrowser = New WebBrowser
         wb.WebBrowser1.ScriptErrorsSuppressed = True
         wb.WebBrowser1.Navigate("https://docs.vendor.example/wiki/display/reference/Ticker+Symbology")
         wb.Show()
     End Sub
-    Private Sub AdxRibbonButton52_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton52_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton52.OnClick
         Dim ie As String = "https://www.vendor.example"
         ' Process.Start with a URL opens the system default browser, not the add-in's own browser
         ' window.
         Process.Start(ie)
     End Sub
-    Private Sub AdxRibbonButton54_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton54_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton54.OnClick
         Dim wb As WebBrowser = New WebBrowser
         wb.WebBrowser1.ScriptErrorsSuppressed = True
         wb.WebBrowser1.Navigate("https://www.vendor.example/contact")
         wb.Show()
     End Sub
-    Private Sub AdxRibbonButton1_OnClick_1(ByVal sender As Object, ByVal control As IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1_OnClick_1(ByVal sender As Object, ByVal control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1.OnClick
         Dim wb As WebBrowser = New WebBrowser
         wb.WebBrowser1.ScriptErrorsSuppressed = True
         wb.WebBrowser1.Navigate("https://tearsheet.vendor.example/search.php")
         ' ShowDialog is modal. Excel does not respond until this window is closed.
         wb.ShowDialog()
     End Sub
-    Private Sub AdxRibbonButton1046_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1046_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1046.OnClick
         Dim wb As WebBrowser = New WebBrowser
         wb.WebBrowser1.ScriptErrorsSuppressed = True
         wb.WebBrowser1.Navigate("https://docs.vendor.example/wiki/display/reference/Excel+Real+Time+Fields")
         wb.Show()
     End Sub
-    Private Sub AdxRibbonButton1047_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1047_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1047.OnClick
         Dim wb As WebBrowser = New WebBrowser
         wb.WebBrowser1.ScriptErrorsSuppressed = True
         wb.WebBrowser1.Navigate("https://docs.vendor.example/wiki/display/reference/Excel+Historical+Fields")
         wb.Show()
     End Sub
-    Private Sub AdxRibbonButton1048_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1048_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1048.OnClick
         Dim wb As WebBrowser = New WebBrowser
         wb.WebBrowser1.ScriptErrorsSuppressed = True
         wb.WebBrowser1.Navigate("https://docs.vendor.example/wiki/display/reference/Economic+and+Commodity+Fields")
         wb.Show()
     End Sub
-    Private Sub AdxRibbonButton1049_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1049_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1049.OnClick
         Dim wb As WebBrowser = New WebBrowser
         wb.WebBrowser1.ScriptErrorsSuppressed = True
         wb.WebBrowser1.Navigate("https://docs.vendor.example/wiki/display/reference/Economic+and+Commodity+Fields")
@@ -305,15 +305,15 @@ Partial Public Class AddinModule
 
     ''Constructor Button Events''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     ''Real-Time Data Quick Functions
-    Private Sub AdxRibbonButton340_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton340_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton340.OnClick
         ' The button's caption is passed as the real-time field. Changing a caption in the ribbon
         ' designer changes the formula that gets written.
         CopyRealtime(AdxRibbonButton340.Caption, "", False, "")
     End Sub
-    Private Sub AdxRibbonButton341_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton341_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton341.OnClick
         CopyRealtime(AdxRibbonButton341.Caption, "", False, "")
     End Sub
-    Private Sub AdxRibbonButton343_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton343_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton343.OnClick
         CopyRealtime(AdxRibbonButton343.Caption, "", False, "")
     End Sub
     Private Sub AdxRibbonButton345_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton345.OnClick
@@ -324,12 +324,12 @@ Partial Public Class AddinModule
     End Sub
 
     ''Historical Data Quick Functions
-    Private Sub AdxRibbonButton373_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton373_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton373.OnClick
         ' The field is fixed here, not taken from the caption. The window is one year ending
         ' today, at daily frequency.
         HistoricalDataConstructor("", "HISTVOL (20)", oneYearAgo, todaysDate, "Daily", "")
     End Sub
-    Private Sub AdxRibbonButton374_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton374_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton374.OnClick
         HistoricalDataConstructor("", "HISTVOL (20)", oneYearAgo, todaysDate, "Daily", "")
     End Sub
     Private Sub AdxRibbonButton390_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton390.OnClick
@@ -364,149 +364,149 @@ Partial Public Class AddinModule
         HistoricalDataConstructor("", "Close", fiveMonthsAgo, todaysDate, "Daily", remainder)
     End Sub
     ''Intraday
-    Private Sub AdxRibbonButton986_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton986_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton986.OnClick
         ' Intraday buttons use a five-day window with "45M" as the frequency. The caption supplies
         ' the field.
         HistoricalDataConstructor("", AdxRibbonButton986.Caption, fiveDaysAgo, todaysDate, "45M", "")
     End Sub
-    Private Sub AdxRibbonButton987_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton987_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton987.OnClick
         HistoricalDataConstructor("", AdxRibbonButton987.Caption, fiveDaysAgo, todaysDate, "45M", "")
     End Sub
-    Private Sub AdxRibbonButton988_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton988_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton988.OnClick
         HistoricalDataConstructor("", AdxRibbonButton988.Caption, fiveDaysAgo, todaysDate, "45M", "")
     End Sub
-    Private Sub AdxRibbonButton989_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton989_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton989.OnClick
         HistoricalDataConstructor("", AdxRibbonButton989.Caption, fiveDaysAgo, todaysDate, "45M", "")
     End Sub
-    Private Sub AdxRibbonButton990_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton990_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton990.OnClick
         HistoricalDataConstructor("", AdxRibbonButton990.Caption, fiveDaysAgo, todaysDate, "45M", "")
     End Sub
 
     ''Pricing
-    Private Sub Close_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub Close_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles Close.OnClick
         ' Price buttons use a three-month daily window and append adjustmentFactor as the extra
         ' argument text.
         HistoricalDataConstructor("", Close.Caption, threeMonthsAgo, todaysDate, "Daily", adjustmentFactor)
     End Sub
-    Private Sub High_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub High_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles High.OnClick
         HistoricalDataConstructor("", High.Caption, threeMonthsAgo, todaysDate, "Daily", adjustmentFactor)
     End Sub
-    Private Sub Low_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub Low_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles Low.OnClick
         HistoricalDataConstructor("", Low.Caption, threeMonthsAgo, todaysDate, "Daily", adjustmentFactor)
     End Sub
-    Private Sub Open_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub Open_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles Open.OnClick
         HistoricalDataConstructor("", Open.Caption, threeMonthsAgo, todaysDate, "Daily", adjustmentFactor)
     End Sub
-    Private Sub Volume_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub Volume_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles Volume.OnClick
         HistoricalDataConstructor("", Volume.Caption, threeMonthsAgo, todaysDate, "Daily", adjustmentFactor)
     End Sub
-    Private Sub Split_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub Split_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles Split.OnClick
         HistoricalDataConstructor("", Split.Caption, threeMonthsAgo, todaysDate, "Daily", adjustmentFactor)
     End Sub
-    Private Sub ExDividend_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub ExDividend_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles ExDividend.OnClick
         ' Ex-dividend passes no adjustmentFactor, unlike the other price buttons.
         HistoricalDataConstructor("", ExDividend.Caption, threeMonthsAgo, todaysDate, "Daily", "")
     End Sub
-    Private Sub AdjustedHigh_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdjustedHigh_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdjustedHigh.OnClick
         HistoricalDataConstructor("", AdjustedHigh.Caption, threeMonthsAgo, todaysDate, "Daily", adjustmentFactor)
     End Sub
-    Private Sub AdjustedLow_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdjustedLow_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdjustedLow.OnClick
         HistoricalDataConstructor("", AdjustedLow.Caption, threeMonthsAgo, todaysDate, "Daily", adjustmentFactor)
     End Sub
-    Private Sub AdjustedClose_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdjustedClose_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdjustedClose.OnClick
         HistoricalDataConstructor("", AdjustedClose.Caption, threeMonthsAgo, todaysDate, "Daily", adjustmentFactor)
     End Sub
-    Private Sub AdjustedOpen_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdjustedOpen_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdjustedOpen.OnClick
         HistoricalDataConstructor("", AdjustedOpen.Caption, threeMonthsAgo, todaysDate, "Daily", adjustmentFactor)
     End Sub
-    Private Sub AdjustedVolume_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdjustedVolume_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdjustedVolume.OnClick
         HistoricalDataConstructor("", AdjustedVolume.Caption, threeMonthsAgo, todaysDate, "Daily", adjustmentFactor)
     End Sub
 
     ''Macroeconomic Data
-    Private Sub AdxRibbonButton2_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton2_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton2.OnClick
         ' For macroeconomic series the caption goes in the first argument, where the price buttons
         ' pass an empty string. "USA" goes where those buttons pass the field, and the frequency
         ' is Yearly.
         HistoricalDataConstructor(AdxRibbonButton2.Caption, "USA", threeMonthsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton3_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton3_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton3.OnClick
         HistoricalDataConstructor(AdxRibbonButton3.Caption, "USA", threeMonthsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub GDP_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub GDP_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles GDP.OnClick
         ' From here on the macroeconomic buttons span five years. The two above span three months.
         HistoricalDataConstructor(GDP.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton7_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton7_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton7.OnClick
         HistoricalDataConstructor(AdxRibbonButton7.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton8_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton8_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton8.OnClick
         HistoricalDataConstructor(AdxRibbonButton8.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton9_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton9_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton9.OnClick
         HistoricalDataConstructor(AdxRibbonButton9.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton10_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton10_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton10.OnClick
         HistoricalDataConstructor(AdxRibbonButton10.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton11_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton11_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton11.OnClick
         HistoricalDataConstructor(AdxRibbonButton11.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton12_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton12_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton12.OnClick
         HistoricalDataConstructor(AdxRibbonButton12.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton13_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton13_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton13.OnClick
         HistoricalDataConstructor(AdxRibbonButton13.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton14_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton14_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton14.OnClick
         HistoricalDataConstructor(AdxRibbonButton14.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton15_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton15_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton15.OnClick
         HistoricalDataConstructor(AdxRibbonButton15.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton16_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton16_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton16.OnClick
         HistoricalDataConstructor(AdxRibbonButton16.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton17_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton17_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton17.OnClick
         HistoricalDataConstructor(AdxRibbonButton17.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton18_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton18_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton18.OnClick
         HistoricalDataConstructor(AdxRibbonButton18.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton19_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton19_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton19.OnClick
         HistoricalDataConstructor(AdxRibbonButton19.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton20_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton20_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton20.OnClick
         HistoricalDataConstructor(AdxRibbonButton20.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton21_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton21_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton21.OnClick
         HistoricalDataConstructor(AdxRibbonButton21.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton22_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton22_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton22.OnClick
         HistoricalDataConstructor(AdxRibbonButton22.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton23_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton23_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton23.OnClick
         HistoricalDataConstructor(AdxRibbonButton23.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton24_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton24_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton24.OnClick
         HistoricalDataConstructor(AdxRibbonButton24.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton25_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton25_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton25.OnClick
         HistoricalDataConstructor(AdxRibbonButton25.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton26_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton26_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton26.OnClick
         HistoricalDataConstructor(AdxRibbonButton26.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton27_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton27_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton27.OnClick
         HistoricalDataConstructor(AdxRibbonButton27.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton28_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton28_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton28.OnClick
         HistoricalDataConstructor(AdxRibbonButton28.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton29_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton29_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton29.OnClick
         HistoricalDataConstructor(AdxRibbonButton29.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton30_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton30_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton30.OnClick
         HistoricalDataConstructor(AdxRibbonButton30.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 

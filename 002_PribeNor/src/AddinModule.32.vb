@@ -12,58 +12,58 @@ Partial Public Class AddinModule
     ''' is requested. Within a group the country is fixed; every button uses the same start, end
     ''' and Yearly frequency.
     ''' </summary>
-    Private Sub AdxRibbonButton31_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton31_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton31.OnClick
         HistoricalDataConstructor(AdxRibbonButton31.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton32_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton32_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton32.OnClick
         HistoricalDataConstructor(AdxRibbonButton32.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton33_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton33_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton33.OnClick
         HistoricalDataConstructor(AdxRibbonButton33.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton34_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton34_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton34.OnClick
         HistoricalDataConstructor(AdxRibbonButton34.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton35_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton35_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton35.OnClick
         HistoricalDataConstructor(AdxRibbonButton35.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton36_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton36_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton36.OnClick
         HistoricalDataConstructor(AdxRibbonButton36.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton37_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton37_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton37.OnClick
         HistoricalDataConstructor(AdxRibbonButton37.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton38_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton38_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton38.OnClick
         HistoricalDataConstructor(AdxRibbonButton38.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton39_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton39_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton39.OnClick
         HistoricalDataConstructor(AdxRibbonButton39.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton40_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton40_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton40.OnClick
         HistoricalDataConstructor(AdxRibbonButton40.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton41_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton41_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton41.OnClick
         HistoricalDataConstructor(AdxRibbonButton41.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton42_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton42_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton42.OnClick
         HistoricalDataConstructor(AdxRibbonButton42.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton43_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton43_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton43.OnClick
         HistoricalDataConstructor(AdxRibbonButton43.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton44_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton44_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton44.OnClick
         HistoricalDataConstructor(AdxRibbonButton44.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton45_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton45_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton45.OnClick
         HistoricalDataConstructor(AdxRibbonButton45.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton46_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton46_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton46.OnClick
         HistoricalDataConstructor(AdxRibbonButton46.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton47_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton47_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton47.OnClick
         HistoricalDataConstructor(AdxRibbonButton47.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton48_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton48_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton48.OnClick
         HistoricalDataConstructor(AdxRibbonButton48.Caption, "USA", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
     ''' <summary>
@@ -149,7 +149,7 @@ Partial Public Class AddinModule
         HistoricalDataConstructor(AdxRibbonButton441.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton360_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton360_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton360.OnClick
 
         ' Any failure here ends the click silently with nothing written, for example no active
         ' cell or a busy clipboard.
@@ -182,11 +182,11 @@ Partial Public Class AddinModule
     ''' method name. CType on Date.Today gives the date in the current culture's short format with
     ''' no time, because the time part is midnight.
     ''' </summary>
-    Private Sub AdxRibbonButton994_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton994_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton994.OnClick
         valueAtRisk("", fiveMonthsAgo, CType(Date.Today, String), ".95", "Historical")
     End Sub
 
-    Private Sub AdxRibbonButton68_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton68_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton68.OnClick
         valueAtRisk("", fiveMonthsAgo, CType(Date.Today, String), ".95", "Parametric")
     End Sub
 

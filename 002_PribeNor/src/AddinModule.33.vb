@@ -547,7 +547,7 @@ Partial Public Class AddinModule
         todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton55_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton55_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton55.OnClick
         HistoricalDataConstructor(AdxRibbonButton55.Caption, "USA", threeMonthsAgo,
         todaysDate, "Yearly", "")
     End Sub

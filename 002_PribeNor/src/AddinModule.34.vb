@@ -160,7 +160,7 @@ Partial Public Class AddinModule
         ' same item from being requested twice. Each click makes one full call.
         HistoricalDataConstructor(AdxRibbonButton458.Caption, "United States", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
-    Private Sub AdxRibbonButton459_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton459_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton459.OnClick
         HistoricalDataConstructor(AdxRibbonButton459.Caption, "United States", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 

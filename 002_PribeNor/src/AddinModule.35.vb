@@ -9,75 +9,75 @@ Partial Public Class AddinModule
     ''' formula. Renaming the button changes what is requested. Every button in this group asks for
     ''' a yearly series from fiveYearsAgo to todaysDate.
     ''' </summary>
-    Private Sub AdxRibbonButton964_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton964_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton964.OnClick
         HistoricalDataConstructor(AdxRibbonButton964.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton965_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton965_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton965.OnClick
         HistoricalDataConstructor(AdxRibbonButton965.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton970_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton970_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton970.OnClick
         HistoricalDataConstructor(AdxRibbonButton970.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton971_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton971_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton971.OnClick
         HistoricalDataConstructor(AdxRibbonButton971.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton972_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton972_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton972.OnClick
         HistoricalDataConstructor(AdxRibbonButton972.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton973_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton973_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton973.OnClick
         HistoricalDataConstructor(AdxRibbonButton973.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton966_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton966_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton966.OnClick
         HistoricalDataConstructor(AdxRibbonButton966.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton967_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton967_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton967.OnClick
         HistoricalDataConstructor(AdxRibbonButton967.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton968_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton968_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton968.OnClick
         HistoricalDataConstructor(AdxRibbonButton968.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton969_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton969_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton969.OnClick
         HistoricalDataConstructor(AdxRibbonButton969.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton974_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton974_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton974.OnClick
         HistoricalDataConstructor(AdxRibbonButton974.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton975_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton975_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton975.OnClick
         HistoricalDataConstructor(AdxRibbonButton975.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton976_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton976_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton976.OnClick
         HistoricalDataConstructor(AdxRibbonButton976.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton977_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton977_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton977.OnClick
         HistoricalDataConstructor(AdxRibbonButton977.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton978_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton978_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton978.OnClick
         HistoricalDataConstructor(AdxRibbonButton978.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton979_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton979_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton979.OnClick
         HistoricalDataConstructor(AdxRibbonButton979.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton980_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton980_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton980.OnClick
         HistoricalDataConstructor(AdxRibbonButton980.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
-    Private Sub AdxRibbonButton981_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton981_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton981.OnClick
         HistoricalDataConstructor(AdxRibbonButton981.Caption, "", fiveYearsAgo, todaysDate, "Yearly", "")
     End Sub
 
@@ -85,22 +85,24 @@ Partial Public Class AddinModule
     ''' Start and end are both todaysDate and the frequency is "N/A", so this report is requested
     ''' for the current date only, not for a range.
     ''' </summary>
-    Private Sub AdxRibbonButton367_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton367_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton367.OnClick
         HistoricalDataConstructor("CFTC COTR", "", todaysDate, todaysDate, "N/A", "")
     End Sub
 
-    Private Sub AdxRibbonButton369_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton369_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton369.OnClick
         HistoricalDataConstructor("ICE COTR", "", todaysDate, todaysDate, "N/A", "")
     End Sub
 
-    Private Sub AdxRibbonButton358_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton358_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton358.OnClick
         ' The inner quote-comma-quote sequences split this text into four arguments. The text
         ' itself has no leading or trailing quote. With portName P it reads
         ' P","ListType=Portfolio","IncludeField=Holdings Base","IncludeField=Holdings Shares.
+        portName = InputBox("Portfolio name:", "Import Your Portfolio")
+        If String.IsNullOrEmpty(portName) Then Exit Sub
         createFunctionAndInputs("MNChains", portName + ControlChars.Quote + "," + ControlChars.Quote + "ListType=Portfolio" + ControlChars.Quote + "," + ControlChars.Quote + "IncludeField=Holdings Base" + ControlChars.Quote + "," + ControlChars.Quote + "IncludeField=Holdings Shares")
     End Sub
 
-    Private Sub AdxRibbonButton462_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton462_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton462.OnClick
         ' Here the caption is the second argument, unlike the yearly buttons above, over a daily
         ' window from fiveDaysAgo to todaysDate.
         HistoricalDataConstructor("", AdxRibbonButton462.Caption, fiveDaysAgo, todaysDate, "Daily", "")
@@ -157,7 +159,7 @@ Partial Public Class AddinModule
         End If
     End Sub
 
-    Private Sub AdxRibbonButton997_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton997_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton997.OnClick
         ' Both dates are "N/A" for this quarterly request, so no date range is sent with the
         ' caption field.
         HistoricalDataConstructor("", AdxRibbonButton997.Caption, "N/A", "N/A", "Quarterly", "")
@@ -168,7 +170,7 @@ Partial Public Class AddinModule
     ''' state. The same pairing holds for 2/6, 3/7, 4/8, 9/10 and 12/13. Changing one side of a pair
     ''' means changing both handlers.
     ''' </summary>
-    Private Sub AdxRibbonCheckBox1_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox1_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox1.OnClick
         If AdxRibbonCheckBox5.Pressed = False And AdxRibbonCheckBox1.Pressed = True Then
             AdxRibbonCheckBox5.Pressed = True
         ElseIf AdxRibbonCheckBox5.Pressed = True And AdxRibbonCheckBox1.Pressed = False Then
@@ -186,7 +188,7 @@ Partial Public Class AddinModule
         CheckMark()
     End Sub
 
-    Private Sub AdxRibbonCheckBox2_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox2_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox2.OnClick
         If AdxRibbonCheckBox6.Pressed = False And AdxRibbonCheckBox2.Pressed = True Then
             AdxRibbonCheckBox6.Pressed = True
         ElseIf AdxRibbonCheckBox6.Pressed = True And AdxRibbonCheckBox2.Pressed = False Then
@@ -195,7 +197,7 @@ Partial Public Class AddinModule
         CheckMark()
     End Sub
 
-    Private Sub AdxRibbonCheckBox3_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox3_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox3.OnClick
         If AdxRibbonCheckBox7.Pressed = False And AdxRibbonCheckBox3.Pressed = True Then
             AdxRibbonCheckBox7.Pressed = True
         ElseIf AdxRibbonCheckBox7.Pressed = True And AdxRibbonCheckBox3.Pressed = False Then
@@ -204,7 +206,7 @@ Partial Public Class AddinModule
         CheckMark()
     End Sub
 
-    Private Sub AdxRibbonCheckBox4_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox4_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox4.OnClick
         If AdxRibbonCheckBox8.Pressed = False And AdxRibbonCheckBox4.Pressed = True Then
             AdxRibbonCheckBox8.Pressed = True
         ElseIf AdxRibbonCheckBox8.Pressed = True And AdxRibbonCheckBox4.Pressed = False Then
@@ -217,7 +219,7 @@ Partial Public Class AddinModule
         CheckMark()
     End Sub
 
-    Private Sub AdxRibbonCheckBox5_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox5_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox5.OnClick
         If AdxRibbonCheckBox1.Pressed = False And AdxRibbonCheckBox5.Pressed = True Then
             AdxRibbonCheckBox1.Pressed = True
         ElseIf AdxRibbonCheckBox1.Pressed = True And AdxRibbonCheckBox5.Pressed = False Then
@@ -231,7 +233,7 @@ Partial Public Class AddinModule
         CheckMark()
     End Sub
 
-    Private Sub AdxRibbonCheckBox6_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox6_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox6.OnClick
         If AdxRibbonCheckBox2.Pressed = False And AdxRibbonCheckBox6.Pressed = True Then
             AdxRibbonCheckBox2.Pressed = True
         ElseIf AdxRibbonCheckBox2.Pressed = True And AdxRibbonCheckBox6.Pressed = False Then
@@ -241,7 +243,7 @@ Partial Public Class AddinModule
 
     End Sub
 
-    Private Sub AdxRibbonCheckBox7_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox7_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox7.OnClick
         If AdxRibbonCheckBox3.Pressed = False And AdxRibbonCheckBox7.Pressed = True Then
             AdxRibbonCheckBox3.Pressed = True
         ElseIf AdxRibbonCheckBox3.Pressed = True And AdxRibbonCheckBox7.Pressed = False Then
@@ -250,7 +252,7 @@ Partial Public Class AddinModule
         CheckMark()
     End Sub
 
-    Private Sub AdxRibbonCheckBox8_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox8_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox8.OnClick
         If AdxRibbonCheckBox4.Pressed = False And AdxRibbonCheckBox8.Pressed = True Then
             AdxRibbonCheckBox4.Pressed = True
         ElseIf AdxRibbonCheckBox4.Pressed = True And AdxRibbonCheckBox8.Pressed = False Then
@@ -263,7 +265,7 @@ Partial Public Class AddinModule
         CheckMark()
     End Sub
 
-    Private Sub AdxRibbonCheckBox9_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox9_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox9.OnClick
         If AdxRibbonCheckBox10.Pressed = False And AdxRibbonCheckBox9.Pressed = True Then
             AdxRibbonCheckBox10.Pressed = True
         ElseIf AdxRibbonCheckBox10.Pressed = True And AdxRibbonCheckBox9.Pressed = False Then
@@ -272,7 +274,7 @@ Partial Public Class AddinModule
         CheckMark()
     End Sub
 
-    Private Sub AdxRibbonCheckBox10_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox10_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox10.OnClick
         If AdxRibbonCheckBox9.Pressed = False And AdxRibbonCheckBox10.Pressed = True Then
             AdxRibbonCheckBox9.Pressed = True
         ElseIf AdxRibbonCheckBox9.Pressed = True And AdxRibbonCheckBox10.Pressed = False Then
@@ -286,7 +288,7 @@ Partial Public Class AddinModule
     ''' it changes none of them. Unchecking any of those four turns 11 off again, in the handlers
     ''' for 1, 4, 5 and 8.
     ''' </summary>
-    Private Sub AdxRibbonCheckBox11_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox11_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox11.OnClick
         If AdxRibbonCheckBox11.Pressed = True Then
             AdxRibbonCheckBox1.Pressed = True
             AdxRibbonCheckBox4.Pressed = True
@@ -296,19 +298,19 @@ Partial Public Class AddinModule
         CheckMark()
     End Sub
 
-    Private Sub AdxRibbonButton1000_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1000_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1000.OnClick
         ' Each click creates a new window shown non-modally, so repeated clicks open several
         ' OptionalArgs windows side by side. Button 999 behaves the same way.
         Dim optForm As OptionalArgs = New OptionalArgs
         optForm.Show()
     End Sub
 
-    Private Sub AdxRibbonButton999_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton999_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton999.OnClick
         Dim optForm As OptionalArgs = New OptionalArgs
         optForm.Show()
     End Sub
 
-    Private Sub AdxRibbonButton1001_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1001_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1001.OnClick
         ' The extra argument text starts with its own comma and carries its own quotes, so it can
         ' be appended as a further argument as it stands. Dropping the leading comma would join it
         ' onto the previous argument.
@@ -318,39 +320,39 @@ Partial Public Class AddinModule
         HistoricalDataConstructor("", "Low", fiveMonthsAgo, todaysDate, "Daily", strType)
     End Sub
 
-    Private Sub AdxRibbonButton1002_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1002_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1002.OnClick
         Dim strType As String = ",""Find=DateOfHigh"""
         HistoricalDataConstructor("", "High", fiveMonthsAgo, todaysDate, "Daily", strType)
     End Sub
 
 
-    Private Sub AdxRibbonButton1003_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1003_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1003.OnClick
         ' The general corporate-action button passes an empty field. Each button after it passes
         ' its own caption, all over one year ending today.
         HistoricalDataConstructor("", "", oneYearAgo, todaysDate, "Corporate Action", "")
     End Sub
 
-    Private Sub AdxRibbonButton1004_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1004_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1004.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1004.Caption, oneYearAgo, todaysDate, "Corporate Action", "")
     End Sub
 
-    Private Sub AdxRibbonButton1005_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1005_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1005.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1005.Caption, oneYearAgo, todaysDate, "Corporate Action", "")
     End Sub
 
-    Private Sub AdxRibbonButton1006_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1006_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1006.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1006.Caption, oneYearAgo, todaysDate, "Corporate Action", "")
     End Sub
 
-    Private Sub AdxRibbonButton1007_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1007_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1007.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1007.Caption, oneYearAgo, todaysDate, "Corporate Action", "")
     End Sub
 
-    Private Sub AdxRibbonButton1008_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1008_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1008.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1008.Caption, oneYearAgo, todaysDate, "Corporate Action", "")
     End Sub
 
-    Private Sub AdxRibbonButton1009_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1009_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1009.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1009.Caption, oneYearAgo, todaysDate, "Corporate Action", "")
     End Sub
 
@@ -528,12 +530,12 @@ Partial Public Class AddinModule
         CopyRealtime("black scholes theoretical value", price, False, "")
     End Sub
 
-    Private Sub AdxRibbonButton1044_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1044_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1044.OnClick
         Dim price As String = "O:AAPL\17A20\125 .0"
         CopyRealtime("binomial tree theoretical value", price, False, "")
     End Sub
 
-    Private Sub AdxRibbonCheckBox12_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox12_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox12.OnClick
         If AdxRibbonCheckBox13.Pressed = False And AdxRibbonCheckBox12.Pressed = True Then
             AdxRibbonCheckBox13.Pressed = True
         ElseIf AdxRibbonCheckBox13.Pressed = True And AdxRibbonCheckBox12.Pressed = False Then
@@ -542,7 +544,7 @@ Partial Public Class AddinModule
         CheckMark()
     End Sub
 
-    Private Sub AdxRibbonCheckBox13_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonCheckBox13_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox13.OnClick
         If AdxRibbonCheckBox12.Pressed = False And AdxRibbonCheckBox13.Pressed = True Then
             AdxRibbonCheckBox12.Pressed = True
         ElseIf AdxRibbonCheckBox12.Pressed = True And AdxRibbonCheckBox13.Pressed = False Then
@@ -551,7 +553,7 @@ Partial Public Class AddinModule
         CheckMark()
     End Sub
 
-    Private Sub AdxRibbonEditBox1_OnChange(sender As Object, Control As AddinExpress.MSO.IRibbonControl, text As String)
+    Private Sub AdxRibbonEditBox1_OnChange(sender As Object, Control As AddinExpress.MSO.IRibbonControl, text As String) Handles AdxRibbonEditBox1.OnChange
         ' The text is read from the control cast to ADXRibbonCustomComboBox rather than from the
         ' text parameter. It is stored in inputName before changeText is called.
         inputName = CType(AdxRibbonEditBox1, AddinExpress.MSO.ADXRibbonCustomComboBox).Text
@@ -559,50 +561,50 @@ Partial Public Class AddinModule
     End Sub
 
 
-    Private Sub AdxRibbonButton1050_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1050_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1050.OnClick
         ' An empty string is passed here, while the buttons that follow pass their own captions to
         ' MarketCreator.
         MarketCreator("")
     End Sub
 
-    Private Sub AdxRibbonButton1051_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1051_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1051.OnClick
         MarketCreator(AdxRibbonButton1051.Caption)
     End Sub
 
-    Private Sub AdxRibbonButton1052_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1052_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1052.OnClick
         MarketCreator(AdxRibbonButton1052.Caption)
     End Sub
 
-    Private Sub AdxRibbonButton1053_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1053_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1053.OnClick
         MarketCreator(AdxRibbonButton1053.Caption)
     End Sub
 
-    Private Sub AdxRibbonButton1054_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1054_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1054.OnClick
         MarketCreator(AdxRibbonButton1054.Caption)
     End Sub
 
-    Private Sub AdxRibbonButton1055_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1055_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1055.OnClick
         MarketCreator(AdxRibbonButton1055.Caption)
     End Sub
 
-    Private Sub AdxRibbonButton1056_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1056_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1056.OnClick
         MarketCreator(AdxRibbonButton1056.Caption)
     End Sub
 
-    Private Sub AdxRibbonButton1057_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1057_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1057.OnClick
         MarketCreator(AdxRibbonButton1057.Caption)
     End Sub
 
-    Private Sub AdxRibbonButton1058_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1058_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1058.OnClick
         MarketCreator(AdxRibbonButton1058.Caption)
     End Sub
 
-    Private Sub AdxRibbonButton1059_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1059_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1059.OnClick
         MarketCreator(AdxRibbonButton1059.Caption)
     End Sub
 
 
-    Private Sub AdxRibbonButton1060_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1060_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1060.OnClick
         ' This button uses the current value of the industry field instead of a caption, so its
         ' result depends on whatever industry holds when clicked.
         MarketCreator(industry)

@@ -13,21 +13,19 @@ Partial Public Class AddinModule
 
     ' -V-V-V-V-V- INSTALLER OF NEW VERSION -V-V-V-V-V-
 
-    Private Sub adxExcelEvents_NewWorkbook(sender As Object, hostObj As Object)
-        ' Runs the version check when a new workbook is created. This handler and the two below
-        ' have no Handles clause, so they run only while attached to the Excel events with
-        ' AddHandler. Nothing here limits how often the check runs, so any once-per-session limit
-        ' must live inside installerOfNewVersion.
+    Private Sub adxExcelEvents_NewWorkbook(sender As Object, hostObj As Object) Handles adxExcelEvents.NewWorkbook
+        ' Runs the version check when a new workbook is created. Nothing here limits how often
+        ' the check runs, so any once-per-session limit must live inside installerOfNewVersion.
         installerOfNewVersion()
     End Sub
 
-    Private Sub adxExcelEvents_WorkbookOpen(sender As Object, hostObj As Object)
+    Private Sub adxExcelEvents_WorkbookOpen(sender As Object, hostObj As Object) Handles adxExcelEvents.WorkbookOpen
         ' Runs the same check each time a workbook is opened. Excel waits for an event handler to
         ' return, so a slow check delays the open.
         installerOfNewVersion()
     End Sub
 
-    Private Sub adxExcelEvents_SheetActivate(sender As Object, hostObj As Object)
+    Private Sub adxExcelEvents_SheetActivate(sender As Object, hostObj As Object) Handles adxExcelEvents.SheetActivate
         ' SheetActivate fires on every switch between sheets, so this is by far the most frequent
         ' caller of installerOfNewVersion in a session. Anything added to that check runs on every
         ' sheet change.
@@ -49,7 +47,7 @@ Partial Public Class AddinModule
     ''' instance, so repeated clicks leave several option windows open. The form outlives this local
     ''' variable because it stays open.
     ''' </summary>
-    Private Sub AdxRibbonButton1113_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean)
+    Private Sub AdxRibbonButton1113_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean) Handles AdxRibbonButton1113.OnClick
         Dim OptionalArgs As OptionalArgs = New OptionalArgs
 
         OptionalArgs.Show()
@@ -61,33 +59,32 @@ Partial Public Class AddinModule
     ''' This opens the same options form as button 1113 and button 1164, so a change to how the form
     ''' is created must be made in all three places.
     ''' </summary>
-    Private Sub AdxRibbonDialogBoxLauncher1_OnAction_1(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean)
+    Private Sub AdxRibbonDialogBoxLauncher1_OnAction_1(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean) Handles AdxRibbonDialogBoxLauncher1.OnAction
         Dim OptionalArgs As OptionalArgs = New OptionalArgs
 
         OptionalArgs.Show()
     End Sub
 
-    Private Sub AdxRibbonButton1114_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean)
+    Private Sub AdxRibbonButton1114_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean) Handles AdxRibbonButton1114.OnClick
         ' The button caption is passed as the screener argument, so editing a caption in the
-        ' designer changes what gets requested. Handlers 1114 to 1119 have no Handles clause and
-        ' run only while attached with AddHandler. From 1120 on, the Handles clause binds each
-        ' handler to its button directly.
+        ' designer changes what gets requested. The Handles clause binds each handler to its
+        ' button directly.
         screener(AdxRibbonButton1114.Caption)
     End Sub
 
-    Private Sub AdxRibbonButton1115_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean)
+    Private Sub AdxRibbonButton1115_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean) Handles AdxRibbonButton1115.OnClick
         screener(AdxRibbonButton1115.Caption)
     End Sub
-    Private Sub AdxRibbonButton1116_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean)
+    Private Sub AdxRibbonButton1116_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean) Handles AdxRibbonButton1116.OnClick
         screener(AdxRibbonButton1116.Caption)
     End Sub
-    Private Sub AdxRibbonButton1117_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean)
+    Private Sub AdxRibbonButton1117_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean) Handles AdxRibbonButton1117.OnClick
         screener(AdxRibbonButton1117.Caption)
     End Sub
-    Private Sub AdxRibbonButton1118_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean)
+    Private Sub AdxRibbonButton1118_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean) Handles AdxRibbonButton1118.OnClick
         screener(AdxRibbonButton1118.Caption)
     End Sub
-    Private Sub AdxRibbonButton1119_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean)
+    Private Sub AdxRibbonButton1119_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean) Handles AdxRibbonButton1119.OnClick
         screener(AdxRibbonButton1119.Caption)
     End Sub
     Private Sub AdxRibbonButton1120_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As System.Boolean) Handles AdxRibbonButton1120.OnClick

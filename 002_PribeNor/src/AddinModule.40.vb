@@ -410,89 +410,89 @@ Partial Public Class AddinModule
         HistoricalDataConstructor(AdxRibbonButton1752.Caption, "", oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1753_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1753_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1753.OnClick
         HistoricalDataConstructor(AdxRibbonButton1753.Caption, "", oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1754_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1754_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1754.OnClick
         HistoricalDataConstructor(AdxRibbonButton1754.Caption, "", oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1755_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1755_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1755.OnClick
         HistoricalDataConstructor(AdxRibbonButton1755.Caption, "", oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1756_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1756_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1756.OnClick
         HistoricalDataConstructor(AdxRibbonButton1756.Caption, "", oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1757_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1757_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1757.OnClick
         HistoricalDataConstructor(AdxRibbonButton1757.Caption, "", oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1758_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1758_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1758.OnClick
         HistoricalDataConstructor(AdxRibbonButton1758.Caption, "", oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1759_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1759_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1759.OnClick
         HistoricalDataConstructor(AdxRibbonButton1759.Caption, "", oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1760_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1760_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1760.OnClick
         HistoricalDataConstructor(AdxRibbonButton1760.Caption, "", oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1768_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1768_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1768.OnClick
         ' The caption is passed as the first argument of calendarsPrint and the second is always
         ' empty, so the caption alone selects what is printed.
         calendarsPrint(AdxRibbonButton1768.Caption, "")
     End Sub
 
-    Private Sub AdxRibbonButton1769_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1769_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1769.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1769.Caption, oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1770_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1770_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1770.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1770.Caption, oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1771_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1771_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1771.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1771.Caption, oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1772_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1772_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1772.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1772.Caption, oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1773_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1773_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1773.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1773.Caption, oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1774_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1774_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1774.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1774.Caption, oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1775_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1775_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1775.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1775.Caption, oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1776_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1776_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1776.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1776.Caption, oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1777_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1777_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1777.OnClick
         HistoricalDataConstructor("", AdxRibbonButton1777.Caption, oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1779_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1779_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1779.OnClick
         calendarsPrint(AdxRibbonButton1779.Caption, "")
     End Sub
 
-    Private Sub AdxRibbonButton1780_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1780_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1780.OnClick
         calendarsPrint(AdxRibbonButton1780.Caption, "")
     End Sub
 
-    Private Sub AdxRibbonButton1781_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1781_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1781.OnClick
         ' The fixed text "CFTC COTR" is sent instead of a caption. The start and end dates are
         ' both todaysDate, and the frequency is "N/A" rather than "Daily".
         HistoricalDataConstructor("CFTC COTR", "", todaysDate, todaysDate, "N/A", "")
@@ -503,13 +503,13 @@ Partial Public Class AddinModule
         HistoricalDataConstructor("CFTC COTR", "Selected", todaysDate, todaysDate, "N/A", "")
     End Sub
 
-    Private Sub AdxRibbonButton1783_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1783_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1783.OnClick
         ' This is the same call as the CFTC button with an empty second argument, but with "ICE
         ' COTR" as the first argument.
         HistoricalDataConstructor("ICE COTR", "", todaysDate, todaysDate, "N/A", "")
     End Sub
 
-    Private Sub AdxRibbonButton1045_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1045_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1045.OnClick
 
         ' Any exception from the call is discarded without a message.
         Try
@@ -522,21 +522,22 @@ Partial Public Class AddinModule
         End Try
     End Sub
 
-    Private Sub AdxRibbonButton1784_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1784_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1784.OnClick
         calendarsPrint(AdxRibbonButton1784.Caption, "")
     End Sub
 
-    Private Sub AdxRibbonButton1785_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1785_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1785.OnClick
         ' This is the only historical button here that uses threeMonthsAgo as its start instead of
         ' oneYearAgo.
         HistoricalDataConstructor("", AdxRibbonButton1785.Caption, threeMonthsAgo, todaysDate, "Daily", "")
     End Sub
 
-    Private Sub AdxRibbonButton1786_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
-
+    Private Sub AdxRibbonButton1787_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1787.OnClick
+        Dim functionGenerator As New FunctionGenerator
+        functionGenerator.Show()
     End Sub
 
-    Private Sub AdxRibbonButton1787_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1786_OnClick(sender As Object, control As AddinExpress.MSO.IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1786.OnClick
         ' A new form is created on each click, so no state carries over from an earlier search
         ' window.
         Dim SearchFundamentals As New SearchFundamentals

@@ -43,14 +43,14 @@ Partial Public Class AddinModule
         End Try
     End Sub
 
-    Private Sub AdxRibbonButton1789_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1789_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1789.OnClick
         ' The button's Caption is the first argument to CopyRealtime, so editing the caption text
         ' changes what is passed, not only what the ribbon shows. The remaining arguments are
         ' fixed at "", False, "" for every real-time button here.
         CopyRealtime(AdxRibbonButton1789.Caption, "", False, "")
     End Sub
 
-    Private Sub AdxRibbonButton1792_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1792_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1792.OnClick
         ' One string carries two quoted values with quote-comma-quote between them, and it has no
         ' leading or trailing quote of its own. For an edit box holding msft it reads
         ' MSFT","ListType=Analyst Ratings. An empty box gives ","ListType=Analyst Ratings with no
@@ -238,7 +238,7 @@ Partial Public Class AddinModule
     End Sub
 
     Private Sub AdxRibbonButton1829_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1829.OnClick
-        HistoricalDataConstructor("", "ARDOWN (25)", oneYearAgo, todaysDate, "Daily", "")
+        HistoricalDataConstructor("", "ARUP (25)", oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
     Private Sub AdxRibbonButton1830_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1830.OnClick
@@ -442,7 +442,7 @@ Partial Public Class AddinModule
     End Sub
 
     Private Sub AdxRibbonButton1877_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1877.OnClick
-        HistoricalDataConstructor("", "UPPERSHADOW", oneYearAgo, todaysDate, "Daily", "")
+        HistoricalDataConstructor("", "LOWERSHADOW", oneYearAgo, todaysDate, "Daily", "")
     End Sub
 
     Private Sub AdxRibbonButton53_OnClick(ByVal sender As System.Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton53.OnClick

@@ -110,37 +110,37 @@ Partial Public Class AddinModule
 
     End Sub
 
-    Private Sub AdxRibbonButton1074_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1074_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1074.OnClick
 
         HistoricalDataConstructor("", AdxRibbonButton1074.Caption, oneYearAgo, todaysDate, "Quarterly", "")
 
     End Sub
 
-    Private Sub AdxRibbonButton1075_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1075_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1075.OnClick
 
         HistoricalDataConstructor("", AdxRibbonButton1075.Caption, oneYearAgo, todaysDate, "Quarterly", "")
 
     End Sub
 
-    Private Sub AdxRibbonButton1076_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1076_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1076.OnClick
 
         HistoricalDataConstructor("", AdxRibbonButton1076.Caption, oneYearAgo, todaysDate, "Quarterly", "")
 
     End Sub
 
-    Private Sub AdxRibbonButton1077_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1077_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1077.OnClick
 
         HistoricalDataConstructor("", AdxRibbonButton1077.Caption, oneYearAgo, todaysDate, "Quarterly", "")
 
     End Sub
 
-    Private Sub AdxRibbonButton1078_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1078_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1078.OnClick
 
         HistoricalDataConstructor("", AdxRibbonButton1078.Caption, oneYearAgo, todaysDate, "Quarterly", "")
 
     End Sub
 
-    Private Sub AdxRibbonButton1080_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1080_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1080.OnClick
 
         ' The doubled quotes give the text , "Transpose=True","RemoveArrayHeaders=True": two
         ' quoted arguments led by a comma, so the fragment can follow the other formula arguments
@@ -150,21 +150,21 @@ Partial Public Class AddinModule
 
     End Sub
 
-    Private Sub AdxRibbonButton1081_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1081_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1081.OnClick
 
         Dim transpose As String = ", ""Transpose=True"",""RemoveArrayHeaders=True"""
         HistoricalDataConstructor("", AdxRibbonButton1081.Caption, oneYearAgo, todaysDate, "Quarterly", transpose)
 
     End Sub
 
-    Private Sub AdxRibbonButton1082_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1082_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1082.OnClick
 
         Dim transpose As String = ", ""Transpose=True"",""RemoveArrayHeaders=True"""
         HistoricalDataConstructor("", AdxRibbonButton1082.Caption, oneYearAgo, todaysDate, "Quarterly", transpose)
 
     End Sub
 
-    Private Sub AdxRibbonCheckBox19_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonCheckBox19_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonCheckBox19.OnClick
         If AdxRibbonCheckBox19.Pressed Then
             ' Turning price adjustment off clears the four other adjustment checkboxes so none of
             ' their options is combined with AdjustmentFactor=None. Unchecking this box does not
@@ -184,7 +184,7 @@ Partial Public Class AddinModule
         Call AdjustmentHeaderChange()
     End Sub
 
-    Private Sub AdxRibbonButton1083_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean)
+    Private Sub AdxRibbonButton1083_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1083.OnClick
 
         ' If todaysDate holds D, this passes ,"D","ReturnDatesAsDateTime=True". The date becomes a
         ' quoted formula argument and the option follows it.
@@ -192,7 +192,7 @@ Partial Public Class AddinModule
 
     End Sub
 
-    Private Sub AdxRibbonButton1079_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1079_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1079.OnClick
 
         ' The caption names the quote that is copied. The remaining arguments are left empty or
         ' False for this button.
@@ -200,20 +200,20 @@ Partial Public Class AddinModule
 
     End Sub
 
-    Private Sub AdxRibbonButton1084_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1084_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1084.OnClick
 
         Call CopyRealtime(AdxRibbonButton1084.Caption, "", False, "")
 
     End Sub
 
-    Private Sub AdxRibbonButton1085_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1085_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1085.OnClick
 
         ' The empty extra text means the calendar is requested with no date argument.
         calendarsPrint(AdxRibbonButton1085.Caption, "")
 
     End Sub
 
-    Private Sub AdxRibbonButton1086_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1086_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1086.OnClick
 
         ' This passes the same quoted date argument as the first calendar button, but without the
         ' ReturnDatesAsDateTime option.
@@ -221,7 +221,7 @@ Partial Public Class AddinModule
 
     End Sub
 
-    Private Sub AdxRibbonButton1087_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
+    Private Sub AdxRibbonButton1087_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1087.OnClick
 
         calendarsPrint(AdxRibbonButton1087.Caption, ",""" + todaysDate + """")
 

@@ -40,7 +40,7 @@ Partial Public Class AddinModule
         '
         'AdxRibbonButton1757
         '
-        Me.AdxRibbonButton1757.Caption = "EURODOLLAR CONTINUOUS 9ONTRACT #9"
+        Me.AdxRibbonButton1757.Caption = "EURODOLLAR CONTINUOUS CONTRACT #9"
         Me.AdxRibbonButton1757.Id = "adxRibbonButton_cd76589a27b64e168f1f3db7ef4252be"
         Me.AdxRibbonButton1757.ImageTransparentColor = System.Drawing.Color.Transparent
         Me.AdxRibbonButton1757.Ribbons = CType(524288, AddinExpress.MSO.ADXRibbons)

@@ -95,6 +95,7 @@ Partial Class FunctionGenerator
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.ListBox1.Enabled = False
         Me.ListBox1.FormattingEnabled = True
+        Me.ListBox1.Items.AddRange(New Object() {"Daily", "Monthly", "Quarterly", "Yearly", "45M", "Corporate Action", "N/A"})
         Me.ListBox1.Location = New System.Drawing.Point(33, 234)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(471, 147)

@@ -7,7 +7,7 @@ namespace Extensibility
     /// COM contract for an add-in's load, unload and startup events; the GUID and dispatch IDs must
     /// match the host's definition.
     /// </summary>
-    [ComImport, Guid("B65AD801-ABAF-11D0-BB8B-00A0C90F2744"), TypeIdentifier]
+    [ComImport, Guid("B65AD801-ABAF-11D0-BB8B-00A0C90F2744")]
     public interface IDTExtensibility2
     {
         [DispId(1)]

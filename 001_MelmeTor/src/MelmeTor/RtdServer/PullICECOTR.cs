@@ -35,7 +35,7 @@ namespace MelmeTor.RtdServer
                 dims1 = 12 * dimMult + 1;
             }
 
-            string chartra_hyperLink = "https://www.theice.com/publicdocs/futures/COTHist2015.csv";
+            string chartra_hyperLink = (Environment.GetEnvironmentVariable("MELMETOR_ICE_URL") ?? "https://www.theice.com") + "/publicdocs/futures/COTHist2015.csv";
             object[,] outputData = new object[0, 0];
 
             //only pull cotr when the end date is within the last week
@@ -45,8 +45,7 @@ namespace MelmeTor.RtdServer
                 return Tuple.Create(outputData, false);
             }
 
-            // The download and parse run five times; each pass rebuilds outputData, so only the
-            // final pass is returned.
+            // The download and parse run five times; later passes overwrite the rows of the first.
             for (int pullIteration = 1; pullIteration <= 5; pullIteration++)//tries to pull the cot of by 5 times to make sure it works
             {
 
@@ -71,13 +70,13 @@ namespace MelmeTor.RtdServer
 
                 // Rows beyond the file length raise IndexOutOfRange, since dims1 comes from the
                 // date range, not the file.
-                outputData = new string[dims1, dims2];
+                if (pullIteration == 1)
+                    outputData = new string[dims1, dims2];
 
                 //break them up into the rows and the coloumns of the data table
                 for (int i = 0; i < dims1; i++)
                 {
-                    // On later passes row 0 is skipped, so the heading row of the returned table
-                    // stays null.
+                    // On later passes row 0 is skipped, so the heading of the first pass stays.
                     if (pullIteration > 1 && i == 0)
                     {
                         i = 1;

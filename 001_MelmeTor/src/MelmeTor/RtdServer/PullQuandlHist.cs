@@ -41,7 +41,7 @@ namespace MelmeTor.RtdServer
             string frq2 = c.ToString();
             frequency = frequency.ToUpper();
             tick = tick.ToUpper();
-            string stringRequest = String.Format("https://www.quandl.com/api/v1/datasets");
+            string stringRequest = String.Format((Environment.GetEnvironmentVariable("MELMETOR_QUANDL_URL") ?? "https://www.quandl.com") + "/api/v1/datasets");
             string code_id = "?auth_token=YOUR_QUANDL_AUTH_TOKEN";
             string start_date = "";
             string end_date = "";

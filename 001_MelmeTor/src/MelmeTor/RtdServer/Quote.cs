@@ -241,7 +241,7 @@ namespace MelmeTor.RtdServer
             {"price to book ratio",             "price to book ratio"},
             {"price to book",                   "price to book ratio"},
             {"p/b",                             "price to book ratio"},
-            {"pb/r",                            "pr"},
+            {"pb/r",                            "price to book ratio"},
             {"open",                            "open"},
             {"pe ratio",                        "pe ratio"},
             {"pe ration",                       "pe ratio"},

@@ -40,10 +40,10 @@ namespace MelmeTor.RtdServer
             string quote = Strings.GetValue(0).ToString().Trim().ToUpper(); // Ticker symbol
             string field = Strings.GetValue(1).ToString().Trim().ToLower(); // Data field
 
-            // Resolve alias for futures
-            if (QuoteFutures.Keys.ContainsKey(field))
+            // Resolve alias for fundamentals
+            if (QuoteFundamentals.Keys.ContainsKey(field))
             {
-                field = QuoteFutures.Keys[field];
+                field = QuoteFundamentals.Keys[field];
             }
 
             string id = string.Empty;
@@ -60,7 +60,7 @@ namespace MelmeTor.RtdServer
 
             // A ticker just added has an empty dictionary here, so the first value comes from
             // whatever GetValue returns for a missing field until OnUpdate replaces the entry.
-            value = ((QuoteFundamentals)_data[quote]).GetValue(field);
+            value = _data.ContainsKey(quote) ? ((QuoteFundamentals)_data[quote]).GetValue(field) : "--";
 
             // Stored as "TICKER@field"; DisconnectData and RefreshData both split on '@', so the
             // key format must stay in step with them.
@@ -80,7 +80,7 @@ namespace MelmeTor.RtdServer
                 quote = quote.Split('@')[0];
 
                 // If another topic still subscribes to the same quote — do not unsubscribe
-                var count = _topics.Where(pair => pair.Value.StartsWith(quote)).Select(pair => pair.Key).Count();
+                var count = _topics.Where(pair => pair.Value.StartsWith(quote + "@")).Select(pair => pair.Key).Count();
                 if (count == 0)
                 {
                     qi.Remove(quote);

@@ -57,7 +57,7 @@ namespace MelmeTor.RtdServer
                 // The topic is stored as "SYMBOL@field". DisconnectData and RefreshData split it
                 // on '@'.
                 regName = string.Format("{0}@{1}", symbol, field);
-                value = ((QuoteFutures)_data[symbol]).GetValue(field);
+                value = _data.ContainsKey(symbol) ? ((QuoteFutures)_data[symbol]).GetValue(field) : "--";
             }
             else
             {
@@ -82,7 +82,7 @@ namespace MelmeTor.RtdServer
             {
                 quote = quote.Split('@')[0];
                 // Remove quote only if it not subscribed by any function
-                var topicCount = _topics.Where(pair => pair.Value.StartsWith(quote)).Select(pair => pair.Key);
+                var topicCount = _topics.Where(pair => pair.Value.StartsWith(quote + "@")).Select(pair => pair.Key);
 
                 if (topicCount.Count() <= 0)
                 {

@@ -72,7 +72,7 @@ namespace MelmeTor.RtdServer
             topic = string.Format("{0}@{1}", symbol, key);
 
             // GetValue
-            value = ((NewsQuote)_data[symbol]).GetValue(key);
+            value = _data.ContainsKey(symbol) ? ((NewsQuote)_data[symbol]).GetValue(key) : "--";
 
             // Topic text is "SYMBOL@field", e.g. "MSFT@title"; RefreshData splits it back on '@'.
             _topics[TopicID] = topic;

@@ -60,7 +60,7 @@ namespace MelmeTor.RtdServer
                     }
                 }
                 id = string.Format("{0}@{1}", symbol, offset);
-                result = ((Quote)_data[symbol]).GetValue(offset);                
+                result = _data.ContainsKey(symbol) ? ((Quote)_data[symbol]).GetValue(offset) : "--";                
             }            
             else
             {
@@ -78,7 +78,7 @@ namespace MelmeTor.RtdServer
             if (quote.Contains("@"))
             {
                 quote = quote.Split('@')[0];
-                var pair = _topics.Where(pair_ => pair_.Value.StartsWith(quote)).Select(pair_ => pair_.Key);
+                var pair = _topics.Where(pair_ => pair_.Value.StartsWith(quote + "@")).Select(pair_ => pair_.Key);
                 if (pair.Count() <= 0)
                 {
                     qi.Remove(quote);

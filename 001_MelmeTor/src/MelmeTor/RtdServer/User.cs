@@ -10,8 +10,8 @@ namespace MelmeTor.RtdServer
     public class User
     {
         private static User instance = null;
-        private const string HOST = "excel.data.quoteserver.example";
-        private const int PORT = 80;
+        private static readonly string HOST = Environment.GetEnvironmentVariable("MELMETOR_QUOTE_HOST") ?? "excel.data.quoteserver.example";
+        private static readonly int PORT = Convert.ToInt32(Environment.GetEnvironmentVariable("MELMETOR_QUOTE_PORT") ?? "80");
         private string auth = "";
 
         private User(string username, string password)

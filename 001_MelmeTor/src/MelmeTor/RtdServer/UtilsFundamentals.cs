@@ -21,7 +21,7 @@ namespace MelmeTor.RtdServer
                     PullResult = PullResult + "QS Symbol," + quotes.ElementAt(i).ToString() + "|";
 
                     string IdAppender = quotes.ElementAt(i).ToString();
-                    string FundamentalPullCV1 = "http://fundamentals.xignite.com/xfundamentals.csv/GetCompanyFundamentalList?IdentifierType=Symbol&Identifier="
+                    string FundamentalPullCV1 = (Environment.GetEnvironmentVariable("MELMETOR_XIGNITE_URL") ?? "http://fundamentals.xignite.com") + "/xfundamentals.csv/GetCompanyFundamentalList?IdentifierType=Symbol&Identifier="
                         + IdAppender
                         + FundamentalKeys.requestKey["requestKey"]
                         + "&UpdatedSince=&_Token=YOUR_API_TOKEN";
@@ -126,7 +126,7 @@ namespace MelmeTor.RtdServer
                         var symbol = FundamentalKeys.requestKey["requestKey"];
                         // The request key is read as a comma-separated list of names, each looked
                         // up in QuoteTags.
-                        var requestVal = symbol.Split(',');
+                        var requestVal = symbol.Split(',', '=');
                         // Assumes the first field contains a comma; otherwise queryVal[1] throws.
                         var queryVal = fields[0].Split(',');
                         string quoteName = queryVal[0].Trim();

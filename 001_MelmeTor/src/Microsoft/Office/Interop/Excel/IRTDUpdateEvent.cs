@@ -27,7 +27,6 @@ namespace Extensibility
     /// the host's numbering.
     /// </summary>
     [Guid("289E9AF1-4973-11D1-AE81-00A0C90F26F4")]
-    [TypeIdentifier("ac0714f2-3d04-11d1-ae7d-00a0c90f26f4", "Extensibility.ext_ConnectMode")]
     public enum ext_ConnectMode
     {
         ext_cm_AfterStartup,
@@ -42,7 +41,6 @@ namespace Extensibility
     /// As with the connect mode, the numeric value of each member comes from its position in the
     /// list.
     /// </summary>
-    [TypeIdentifier("ac0714f2-3d04-11d1-ae7d-00a0c90f26f4", "Extensibility.ext_DisconnectMode")]
     [Guid("289E9AF2-4973-11D1-AE81-00A0C90F26F4")]
     public enum ext_DisconnectMode
     {

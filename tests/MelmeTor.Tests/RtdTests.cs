@@ -1,0 +1,172 @@
+using System;
+using System.Collections;
+using System.Linq;
+using System.Net;
+using System.Net.Sockets;
+using System.Reflection;
+using System.Reflection.Emit;
+using System.Threading;
+using System.Windows.Forms;
+using MelmeTor.RtdServer;
+using Microsoft.Win32;
+using Xunit;
+using RtdQuotes = MelmeTor.RtdServer.RtdServer;
+
+namespace MelmeTor.Tests
+{
+    // The four RTD servers driven as Excel drives them (ServerStart, ConnectData, RefreshData,
+    // DisconnectData, ServerTerminate) against stubs/Servers.
+    [Collection("Servers")]
+    public class RtdTests
+    {
+        public RtdTests(ServersFixture servers) { }
+
+        /// <summary>Base of the ServerStart callback; MelmeTor's IRTDUpdateEvent is an embedded
+        /// interop type no other assembly can name, so it is added to a subclass at run time.</summary>
+        public class Callback { public int Count; public virtual void UpdateNotify() { Interlocked.Increment(ref Count); } }
+
+        static readonly Lazy<Type> callbackType = new Lazy<Type>(() => AppDomain.CurrentDomain
+            .DefineDynamicAssembly(new AssemblyName("RtdCallback"), AssemblyBuilderAccess.Run).DefineDynamicModule("RtdCallback")
+            .DefineType("RtdCallback", TypeAttributes.Public, typeof(Callback), new[] { typeof(RtdNews).GetMethod("ServerStart").GetParameters()[0].ParameterType })
+            .CreateType());
+
+        static object Call(object server, string name, params object[] args) => server.GetType().GetMethod(name).Invoke(server, args);
+
+        static object Connect(object server, int topic, string symbol, string field) => Call(server, "ConnectData", topic, new object[] { symbol, field }, false);
+
+        static Callback Start(object server)
+        {
+            var callback = (Callback)Activator.CreateInstance(callbackType.Value);
+            Call(server, "ServerStart", callback);
+            return callback;
+        }
+
+        /// <summary>Starts the server, connects each symbol/field pair as topics 0, 1, ... and returns their
+        /// values at the refresh after the first topic left its placeholder; the server is left running.</summary>
+        static string[] Values(object server, params string[] pairs)
+        {
+            Callback callback = Start(server);
+            object first = null;   // connected last: a fetch that holds its symbol holds all the others
+            for (int i = pairs.Length - 2; i >= 0; i -= 2) first = Connect(server, i / 2, pairs[i], pairs[i + 1]);
+            var values = new string[pairs.Length / 2];
+            bool arrived = false;
+            for (DateTime end = DateTime.Now.AddSeconds(60); !arrived && DateTime.Now < end;)
+            {
+                arrived = values[0] != null && values[0] != first.ToString();
+                Thread.Sleep(250);
+                var args = new object[] { 0 };
+                var data = (Array)Call(server, "RefreshData", args);
+                for (int i = 0; i < (int)args[0]; i++) values[(int)data.GetValue(0, i)] = Convert.ToString(data.GetValue(1, i));
+            }
+            Assert.True(callback.Count > 0);
+            return values;
+        }
+
+        static void SignIn()
+        {
+            PortRTFutures.isAuthorized["ISAUTHORIZED"] = true;
+            User.CreateInstance(ServersFixture.UserName, ServersFixture.Password);
+        }
+
+        [Fact]
+        public void Quotes_AliasesUnknownShape_AndDisconnectDropsTheSymbol()
+        {
+            SignIn();
+            var rtd = new RtdQuotes();
+            Assert.Equal(new[] { "109.33", "46.75", "109.36", "Microsoft Corporation", "N/A", "--", "162.06", "--" },
+                Values(rtd, "AAPL", "last", "MSFT", "bid", "AAPL", "ask", "msft", "name", "AAPL", "pb/r", "A*B", "last", "IBM", "last", "IBMX", "last"));
+            rtd.DisconnectData(6);                                 // IBM's last topic; IBMX stays
+            Assert.Equal("--", Connect(rtd, 8, "IBM", "last"));    // dropped: placeholder again
+            Assert.Equal("109.33", Connect(rtd, 9, "AAPL", "last"));
+            rtd.ServerTerminate();
+        }
+
+        [Fact]
+        public void Quotes_PastTheLimit_Form9ShowsUntilItsOk()
+        {
+            SignIn();
+            var rtd = new RtdQuotes();
+            Start(rtd);
+            for (int i = 0; i <= 2000; i++) Connect(rtd, i, "S" + i, "last");
+            int shown = 0;
+            var timer = new System.Windows.Forms.Timer { Interval = 100, Enabled = true };
+            timer.Tick += (s, e) =>
+            {
+                var form = Application.OpenForms.OfType<Form9>().FirstOrDefault();
+                if (form != null) ((Button)form.Controls.Find(++shown == 1 ? "closeButton" : "okButton", true)[0]).PerformClick();
+            };
+            Assert.Equal("--", Connect(rtd, 2001, "X1", "last"));
+            Connect(rtd, 2002, "X2", "last");
+            Connect(rtd, 2003, "X3", "last");
+            timer.Dispose();
+            rtd.ServerTerminate();
+            PortRTFutures.wantToViewExceedPrompt["VIEWER"] = true;
+            Assert.Equal(2, shown);
+        }
+
+        [Fact]
+        public void Futures_FieldsOfTwoSymbols()
+        {
+            var rtd = new RtdFutures();
+            Assert.Equal(new[] { "2046.25", "2039.25", "E-mini S&P 500 Mar 2015" },
+                Values(rtd, "F:ESH15", "last", "F:ESM15", "bid", "F:ESH15", "name"));
+            rtd.ServerTerminate();
+        }
+
+        [Fact]
+        public void Fundamentals_FieldsAndAliasesOfTwoSymbols()
+        {
+            var rtd = new RtdFundamentals();
+            Assert.Equal(new[] { "Computer Hardware", "United States", "037833100", "951692" },
+                Values(rtd, "AAPL", "industry", "MSFT", "country", "AAPL", "cusip number", "MSFT", "valor"));
+            rtd.ServerTerminate();
+        }
+
+        [Fact]
+        public void Fundamentals_UnknownSymbol_MarksRequestedFields()
+        {
+            var q = (QuoteFundamentals)QuoteInfoBuilderFundamentals.Create().AddQuotes(new[] { "ZZZZ" }).Execute()["ZZZZ"];
+            Assert.Equal("--", q.GetValue("industry"));
+            Assert.Equal("--", q.GetValue("country"));
+        }
+
+        [Fact]
+        public void News_FieldsOfTwoSymbolsAfterSignIn()
+        {
+            SignIn();
+            var rtd = new RtdNews();
+            Assert.Equal(new[] { "Apple shares slip in first session of 2015", "Tech Daily" },
+                Values(rtd, "AAPL", "title", "MSFT", "name of publisher"));
+            rtd.ServerTerminate();
+        }
+
+        [Fact]
+        public void Futures_AServerThatAnswersNothing_GivesNoData()
+        {
+            var silent = new TcpListener(IPAddress.Loopback, 0);
+            silent.Start();
+            int port = PortRTFutures.RTPORT["PORTNUMBER"];
+            PortRTFutures.RTPORT["PORTNUMBER"] = ((IPEndPoint)silent.LocalEndpoint).Port;
+            Hashtable update = null;
+            var qi = new QuotesInformerFutures(new[] { "F:ESH15" });
+            qi.OnUpdate += data => update = data;
+            qi.RefreshData(null);
+            PortRTFutures.RTPORT["PORTNUMBER"] = port;
+            silent.Stop();
+            Assert.Empty(update);
+        }
+
+        [Fact]
+        public void RegisterFunction_WritesAndUnregisterRemovesTheProgrammableKey()
+        {
+            foreach (Type t in new[] { typeof(RtdQuotes), typeof(RtdFutures), typeof(RtdFundamentals), typeof(RtdNews) })
+            {
+                string key = string.Format(@"CLSID\{{{0}}}\Programmable", t.GUID.ToString().ToUpper());
+                t.GetMethod("RegisterFunction").Invoke(null, new object[] { t });
+                Assert.NotNull(Registry.ClassesRoot.OpenSubKey(key));
+                t.GetMethod("UnregisterFunction").Invoke(null, new object[] { t });
+                Assert.Null(Registry.ClassesRoot.OpenSubKey(key));
+            }
+        }
+    }
+}
