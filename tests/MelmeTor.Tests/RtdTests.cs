@@ -38,6 +38,7 @@ namespace MelmeTor.Tests
         {
             var callback = (Callback)Activator.CreateInstance(callbackType.Value);
             Call(server, "ServerStart", callback);
+            PortRTFutures.isAuthorized["ISAUTHORIZED"] = false;   // as a new process starts, for the next test
             return callback;
         }
 
