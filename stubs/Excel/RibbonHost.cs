@@ -27,7 +27,7 @@ public static class RibbonHost
         App = new Application();
         var module = (ADXAddinModule)Activator.CreateInstance(type);
         Array custom = new object[0];
-        module.OnConnection(App, 0, null, ref custom); // 0: ext_cm_AfterStartup
+        ((Extensibility.IDTExtensibility2)module).OnConnection(App, Extensibility.ext_ConnectMode.ext_cm_AfterStartup, null, ref custom);
         return module;
     }
 
@@ -72,19 +72,19 @@ public static class RibbonHost
     }
 
     /// <summary>addin &lt;ProgId&gt; then commands in order: list | click &lt;path&gt; |
-    /// type &lt;text&gt; | event &lt;name&gt; | print.</summary>
+    /// type &lt;text&gt; | event &lt;name&gt; | print | signin.</summary>
     public static int Run(string[] args)
     {
         if (args.Length < 2 || args[0] != "addin")
         {
-            Console.Error.WriteLine("usage: Excel.exe [--load <dll>]... addin <ProgId> [list | click <path> | type <text> | event <name> | print]...");
+            Console.Error.WriteLine("usage: Excel.exe [--load <dll>]... addin <ProgId> [list | click <path> | type <text> | event <name> | print | signin]...");
             return 2;
         }
         object module = Start(args[1]);
         for (int i = 2; i < args.Length; i++)
         {
             string command = args[i];
-            string arg = command == "list" || command == "print" ? null
+            string arg = command == "list" || command == "print" || command == "signin" ? null
                 : i + 1 < args.Length ? args[++i] : throw new ArgumentException(command + " needs an argument");
             switch (command)
             {
@@ -93,6 +93,7 @@ public static class RibbonHost
                 case "type": TypeText(module, arg); break;
                 case "event": RaiseEvent(module, arg); break;
                 case "print": Console.WriteLine(App.ActiveCell.Formula); break;
+                case "signin": SignIn(); break;
                 default: Console.Error.WriteLine("unknown command " + command); return 2;
             }
             while (System.Windows.Forms.Application.OpenForms.Count > 0)
@@ -102,6 +103,13 @@ public static class RibbonHost
             }
         }
         return 0;
+    }
+
+    /// <summary>Starts the quote RTD server in this process, as Excel does for a workbook's first
+    /// real-time cell: its ServerStart opens the sign-in dialog.</summary>
+    private static void SignIn()
+    {
+        ((IRtdServer)Activator.CreateInstance(Program.FindType("MelmeTor.RtdServer"))).ServerStart(new RtdHost.UpdateEvent());
     }
 
     private static void List(object module)

@@ -6,8 +6,7 @@ using System;
 using System.Collections.Generic;
 using System.Globalization;
 using System.Linq;
-using System.Reflection;
-using System.Reflection.Emit;
+using Microsoft.Office.Interop.Excel;
 using System.Threading;
 
 public static class RtdHost
@@ -15,24 +14,13 @@ public static class RtdHost
     public static TimeSpan TimeOut = TimeSpan.FromSeconds(90);
     private static readonly AutoResetEvent notified = new AutoResetEvent(false);
 
-    /// <summary>Base of the callback handed to ServerStart; NewCallback adds the server's own
-    /// IRTDUpdateEvent to it (MelmeTor declares that interface as an embedded interop type,
-    /// which another assembly cannot name, and Mono has no type equivalence).</summary>
-    public class UpdateEvent
+    /// <summary>The callback handed to ServerStart: the server calls UpdateNotify when new values
+    /// are ready.</summary>
+    public class UpdateEvent : IRTDUpdateEvent
     {
         public volatile bool Pending;
         public Action Notified;
-        public virtual void UpdateNotify() { Pending = true; Notified?.Invoke(); }
-    }
-
-    public static UpdateEvent NewCallback(Type serverType, Action notified)
-    {
-        Type iface = serverType.GetMethod("ServerStart").GetParameters()[0].ParameterType;
-        TypeBuilder tb = AppDomain.CurrentDomain.DefineDynamicAssembly(new AssemblyName("RtdCallback"), AssemblyBuilderAccess.Run)
-            .DefineDynamicModule("RtdCallback").DefineType("RtdCallback", TypeAttributes.Public, typeof(UpdateEvent), new[] { iface });
-        var callback = (UpdateEvent)Activator.CreateInstance(tb.CreateType());
-        callback.Notified = notified;
-        return callback;
+        public void UpdateNotify() { Pending = true; Notified?.Invoke(); }
     }
 
     private class Topic
@@ -42,7 +30,7 @@ public static class RtdHost
 
     private class Server
     {
-        public dynamic Rtd; public UpdateEvent Callback;
+        public IRtdServer Rtd; public UpdateEvent Callback;
         public List<Topic> Topics = new List<Topic>(); public bool Changed, Settled; public int Quiet;
     }
 
@@ -55,8 +43,8 @@ public static class RtdHost
         for (int i = 1; i < args.Length;)
         {
             Type type = Program.FindType(args[i]);
-            if (type != null && type.GetInterface("IRtdServer") != null)
-                servers.Add(new Server { Rtd = Activator.CreateInstance(type), Callback = NewCallback(type, () => notified.Set()) });
+            if (type != null && typeof(IRtdServer).IsAssignableFrom(type))
+                servers.Add(new Server { Rtd = (IRtdServer)Activator.CreateInstance(type), Callback = new UpdateEvent { Notified = () => notified.Set() } });
             else if (servers.Count == 0 || i + 1 == args.Length)
             {
                 Console.Error.WriteLine("usage: rtd <ProgId> <symbol> <field> [<symbol> <field> ...] (no RTD server " + args[i] + ")");
@@ -68,7 +56,7 @@ public static class RtdHost
         }
         foreach (Server s in servers)
         {
-            s.Rtd.ServerStart((dynamic)s.Callback);
+            s.Rtd.ServerStart(s.Callback);
             foreach (Topic t in s.Topics)
             {
                 Array strings = new object[] { t.Symbol, t.Field };

@@ -3,11 +3,10 @@ using System.Collections;
 using System.Linq;
 using System.Net;
 using System.Net.Sockets;
-using System.Reflection;
-using System.Reflection.Emit;
 using System.Threading;
 using System.Windows.Forms;
 using MelmeTor.RtdServer;
+using Microsoft.Office.Interop.Excel;
 using Microsoft.Win32;
 using Xunit;
 using RtdQuotes = MelmeTor.RtdServer.RtdServer;
@@ -21,30 +20,27 @@ namespace MelmeTor.Tests
     {
         public RtdTests(ServersFixture servers) { }
 
-        /// <summary>Base of the ServerStart callback; MelmeTor's IRTDUpdateEvent is an embedded
-        /// interop type no other assembly can name, so it is added to a subclass at run time.</summary>
-        public class Callback { public int Count; public virtual void UpdateNotify() { Interlocked.Increment(ref Count); } }
+        /// <summary>The ServerStart callback: counts the server's UpdateNotify calls.</summary>
+        class Callback : IRTDUpdateEvent { public int Count; public void UpdateNotify() { Interlocked.Increment(ref Count); } }
 
-        static readonly Lazy<Type> callbackType = new Lazy<Type>(() => AppDomain.CurrentDomain
-            .DefineDynamicAssembly(new AssemblyName("RtdCallback"), AssemblyBuilderAccess.Run).DefineDynamicModule("RtdCallback")
-            .DefineType("RtdCallback", TypeAttributes.Public, typeof(Callback), new[] { typeof(RtdNews).GetMethod("ServerStart").GetParameters()[0].ParameterType })
-            .CreateType());
-
-        static object Call(object server, string name, params object[] args) => server.GetType().GetMethod(name).Invoke(server, args);
-
-        static object Connect(object server, int topic, string symbol, string field) => Call(server, "ConnectData", topic, new object[] { symbol, field }, false);
-
-        static Callback Start(object server)
+        static object Connect(IRtdServer server, int topic, string symbol, string field)
         {
-            var callback = (Callback)Activator.CreateInstance(callbackType.Value);
-            Call(server, "ServerStart", callback);
+            Array strings = new object[] { symbol, field };
+            bool getNew = false;
+            return server.ConnectData(topic, ref strings, ref getNew);
+        }
+
+        static Callback Start(IRtdServer server)
+        {
+            var callback = new Callback();
+            server.ServerStart(callback);
             PortRTFutures.isAuthorized["ISAUTHORIZED"] = false;   // as a new process starts, for the next test
             return callback;
         }
 
         /// <summary>Starts the server, connects each symbol/field pair as topics 0, 1, ... and returns their
         /// values at the refresh after the first topic left its placeholder; the server is left running.</summary>
-        static string[] Values(object server, params string[] pairs)
+        static string[] Values(IRtdServer server, params string[] pairs)
         {
             Callback callback = Start(server);
             object first = null;   // connected last: a fetch that holds its symbol holds all the others
@@ -55,9 +51,9 @@ namespace MelmeTor.Tests
             {
                 arrived = values[0] != null && values[0] != first.ToString();
                 Thread.Sleep(250);
-                var args = new object[] { 0 };
-                var data = (Array)Call(server, "RefreshData", args);
-                for (int i = 0; i < (int)args[0]; i++) values[(int)data.GetValue(0, i)] = Convert.ToString(data.GetValue(1, i));
+                int count = 0;
+                Array data = server.RefreshData(ref count);
+                for (int i = 0; i < count; i++) values[(int)data.GetValue(0, i)] = Convert.ToString(data.GetValue(1, i));
             }
             Assert.True(callback.Count > 0);
             return values;

@@ -140,14 +140,6 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub SymbolLabels_ShowDashesWhenLookupFails()
-        ' No sign-in in this process: the quote lookup fails.
-        m.industry = "old"
-        RibbonHost.TypeText(m, "zzz")
-        Assert.Equal({"Name: --", "Exchange: --", "Industry: --", ""}, {m.AdxRibbonLabel3.Caption, m.AdxRibbonLabel5.Caption, m.AdxRibbonLabel4.Caption, m.industry})
-    End Sub
-
-    <Fact>
     Public Sub About_ShowsVersion_VersionCheckTellsOncePerSessionWhenOlder()
         Assert.Equal({"ABOUT"}, Opened(Of Form)(Sub() RibbonHost.Click(m, "AdxRibbonButton538")))
         Assert.Equal(New Version(3, 10, 0, 0), m.thisVersion)
@@ -167,5 +159,21 @@ Public Class DialogTests
         Finally
             PortRTFutures.checkVersion("currentVersion") = saved
         End Try
+    End Sub
+End Class
+
+' The symbol labels, looked up in the stand-in data servers after sign-in.
+<Collection("RibbonHost")>
+Public Class SymbolLabelTests
+    Implements IClassFixture(Of MelmeTor.Tests.ServersFixture)
+
+    <Fact>
+    Public Sub TypedSymbol_FillsLabelsFromTheData_AndDashesWhenLookupFails()
+        Dim m As AddinModule = CType(RibbonHost.Start(), AddinModule)
+        User.CreateInstance(MelmeTor.Tests.ServersFixture.UserName, MelmeTor.Tests.ServersFixture.Password)
+        RibbonHost.TypeText(m, "aapl")
+        Assert.Equal({"Name: Apple Inc.", "Exchange: NASDAQ", "Industry: Computer Hardware"}, {m.AdxRibbonLabel3.Caption, m.AdxRibbonLabel5.Caption, m.AdxRibbonLabel4.Caption})
+        RibbonHost.TypeText(m, "zzzz")
+        Assert.Equal({"Name: --", "Exchange: --", "Industry: --", ""}, {m.AdxRibbonLabel3.Caption, m.AdxRibbonLabel5.Caption, m.AdxRibbonLabel4.Caption, m.industry})
     End Sub
 End Class

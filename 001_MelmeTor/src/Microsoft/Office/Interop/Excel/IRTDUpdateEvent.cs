@@ -7,7 +7,7 @@ namespace Microsoft.Office.Interop.Excel
     /// This interface is provided by Excel and as such must be refernced as such
     /// as managed system to handle the communication. 
     /// </summary>
-    [Guid("A43788C1-D91B-11D3-8F39-00C04F3651B8"), TypeIdentifier]
+    [Guid("A43788C1-D91B-11D3-8F39-00C04F3651B8")]
     [ComImport]
     public interface IRTDUpdateEvent
     {

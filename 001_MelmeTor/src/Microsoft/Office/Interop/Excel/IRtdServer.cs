@@ -7,7 +7,7 @@ namespace Microsoft.Office.Interop.Excel
     /// This interface is provided by Excel and as such must be refernced as such
     /// as managed system to handle the communication. 
     /// </summary>
-    [Guid("EC0E6191-DB51-11D3-8F3E-00C04F3651B8"), TypeIdentifier]
+    [Guid("EC0E6191-DB51-11D3-8F3E-00C04F3651B8")]
     [ComImport]
     public interface IRtdServer
     {
