@@ -1,6 +1,4 @@
 Imports AddinExpress.MSO
-Imports System.Drawing
-Imports Microsoft.Office.Interop.Excel
 
 Partial Public Class AddinModule
     Inherits AddinExpress.MSO.ADXAddinModule

@@ -1,4 +1,3 @@
-Option Strict Off
 Imports System.Windows.Forms
 Imports MelmeTor.RtdServer
 Imports PribeNor
