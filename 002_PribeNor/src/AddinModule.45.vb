@@ -62,14 +62,7 @@ Partial Public Class AddinModule
                 End If
 
                 ' optionalArgs is appended raw: it starts with a comma and carries its own quotes.
-                If String.IsNullOrEmpty(tick) Then
-                    If String.IsNullOrEmpty(AdxRibbonEditBox1.Text) Then
-                        tick = "AAPL"
-                    Else
-                        tick = AdxRibbonEditBox1.Text.ToUpper
-                    End If
-                End If
-                constructor = "=" & formulaStart & "HistoricalData(""" & tick & """,""" & field & """,""" & startDate & """,""" & endDate & """,""" & frequency & """" & optionalArgs & removeDates & reverse & tpos & removeHeaders & ")" & formulaEnd
+                constructor = "=" & formulaStart & "HistoricalData(""" & tickOrDefault(tick) & """,""" & field & """,""" & startDate & """,""" & endDate & """,""" & frequency & """" & optionalArgs & removeDates & reverse & tpos & removeHeaders & ")" & formulaEnd
             End If
             My.Computer.Clipboard.SetText(constructor)
             ExcelApp.ActiveCell.PasteSpecial(XlPasteType.xlPasteAll, XlPasteSpecialOperation.xlPasteSpecialOperationNone)
@@ -99,14 +92,7 @@ Partial Public Class AddinModule
                     unit = ",""ReturnUnit=TRUE"""
                 End If
 
-                If String.IsNullOrEmpty(tick) Then
-                    If String.IsNullOrEmpty(AdxRibbonEditBox1.Text) Then
-                        tick = "AAPL"
-                    Else
-                        tick = AdxRibbonEditBox1.Text.ToUpper
-                    End If
-                End If
-                constructor = "=RealtimeData(""" & tick & """,""" & field & """" & optionalArgs & reportType & unit & ")"
+                constructor = "=RealtimeData(""" & tickOrDefault(tick) & """,""" & field & """" & optionalArgs & reportType & unit & ")"
             End If
             My.Computer.Clipboard.SetText(constructor)
             ExcelApp.ActiveCell.PasteSpecial(XlPasteType.xlPasteAll, XlPasteSpecialOperation.xlPasteSpecialOperationNone)
@@ -114,6 +100,13 @@ Partial Public Class AddinModule
         Catch ex As Exception
         End Try
     End Sub
+
+    ''' <summary>The tick given, else the edit box's symbol upper-cased, else AAPL.</summary>
+    Private Function tickOrDefault(ByVal tick As String) As String
+        If Not String.IsNullOrEmpty(tick) Then Return tick
+        If String.IsNullOrEmpty(AdxRibbonEditBox1.Text) Then Return "AAPL"
+        Return AdxRibbonEditBox1.Text.ToUpper
+    End Function
 
     ''List Functions'''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     Public Sub createFunctionAndInputs(ByVal functionName As String, ByVal inputs As String)
