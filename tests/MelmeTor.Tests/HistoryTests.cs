@@ -32,10 +32,12 @@ namespace MelmeTor.Tests
             Assert.Equal(lastRow, Row(r.Item1, 3));
         }
 
-        [Fact]
-        public void MoneyHistDailyField()
+        [Theory]
+        [InlineData("close")]
+        [InlineData("last")]
+        public void MoneyHistDailyField(string field)
         {
-            var r = PullMoneyHist.testifMoneyValue("AAPL", "close", "2015-01-05", "2015-01-06", "1D");
+            var r = PullMoneyHist.testifMoneyValue("AAPL", field, "2015-01-05", "2015-01-06", "1D");
             Assert.True(r.Item2);
             Assert.Equal("Date/Time,Close", Row(r.Item1, 0));
             Assert.Equal("2015-01-06 16:00:00,106.26", Row(r.Item1, 2));

@@ -29,7 +29,8 @@ namespace MelmeTor.RtdServer
             {
                 if (field.ToLower() == "open" || field.ToLower() == "high"
                     || field.ToLower() == "low" || field.ToLower() == "close"
-                    || field.ToLower() == "volume" || field == "" || field.ToUpper() == "VWAP")
+                    || field.ToLower() == "volume" || field == "" || field.ToUpper() == "VWAP"
+                    || field.ToLower() == "last")
                 {
                 }
                 else
