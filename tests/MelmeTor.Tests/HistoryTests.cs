@@ -70,6 +70,7 @@ namespace MelmeTor.Tests
         [InlineData("GDP", "USA", "2016-01-01", "2016-12-31", "Q", 5, "2016-10-01,18869.4")]
         [InlineData("UNEMPLOYMENT RATE, % OF TOTAL LABOR FORCE", "AUSTRALIA", "2014-01-01", "2016-12-31", "A", 4, "2016-12-31,5.7")]
         [InlineData("BITCOIN MARKET PRICE USD", "", "2016-10-01", "2016-12-31", "M", 4, "2016-12-01,745.7")]
+        [InlineData("GDP", "USA", "2016-01-01", "2016-12-31", "A_rdiff", 2, "2016-10-01,18869.4")]
         [InlineData("AAPL", "CLOSE", "2016-01-01", "2016-06-30", "QUARTERLY", 3, "2016-06-01,98.46")]
         [InlineData("AAPL", "REVENUE", "2016-01-01", "2016-12-31", "QUARTERLY", 5, "2016-12-31,78351000000.0")]
         [InlineData("LBMA/GOLD", "QUANDL", "2016-12-01", "2016-12-31", "D", 3, "2016-12-30,1151.0,--,935.21,--,1092.32,--")]
@@ -81,10 +82,13 @@ namespace MelmeTor.Tests
             Assert.Equal(firstRow, Row(r.Item1, 1));
         }
 
-        [Fact]
-        public void QuandlUnknownTickerAndField()
+        [Theory]
+        [InlineData("NO SUCH SERIES", "NO FIELD", "M")]
+        [InlineData("GDP", "GERMANY", "Q")]         // FRED series outside the US
+        [InlineData("AAPL", "REVENUE", "MONTHLY")]  // not a reporting period
+        public void QuandlUnknownTickerAndField(string tick, string field, string frequency)
         {
-            var r = PullQuandlHist.testifQuandlData("NO SUCH SERIES", "NO FIELD", "2016-01-01", "2016-12-31", "M");
+            var r = PullQuandlHist.testifQuandlData(tick, field, "2016-01-01", "2016-12-31", frequency);
             Assert.False(r.Item2);
             Assert.Empty(r.Item1);
         }

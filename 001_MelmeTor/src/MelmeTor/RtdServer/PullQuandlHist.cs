@@ -18,11 +18,11 @@ namespace MelmeTor.RtdServer
         public static Tuple<object[,], bool> testifQuandlData(string tick, string field, string startDate, string endDate, string frequency)
         {
             string frq = "";
-            // The Quandl frequency suffix is looked up from the whole frequency text, before it is
-            // split on '&' or '_'.
-            if (QuandlCodes.frequenciesUserInputted.ContainsKey(frequency.ToUpper()))
+            // The Quandl frequency suffix is looked up from the frequency text before any '&' or
+            // '_' separator.
+            if (QuandlCodes.frequenciesUserInputted.ContainsKey(frequency.Split('&', '_')[0].ToUpper()))
             {
-                frq = QuandlCodes.frequenciesUserInputted[frequency.ToUpper()];
+                frq = QuandlCodes.frequenciesUserInputted[frequency.Split('&', '_')[0].ToUpper()];
                 frq = QuandlCodes.frequenciesQuand[frq];
             }
             char[] delimiterChars = { '&', '_' };
@@ -66,14 +66,15 @@ namespace MelmeTor.RtdServer
             if (QuandlCodes.FREDCodes.ContainsKey(tick))
             {
                 // A FRED ticker is only requested when the field names the United States.
-                // Otherwise stringRequest stays at the bare dataset path, and that path is still
-                // fetched.
+                // Otherwise no data is returned.
                 if (field.ToUpper().Equals("USA") || field.ToUpper().Equals("US") || field.ToUpper().Equals("UNITED STATES") || field.ToUpper().Equals("UNITED STATES OF AMERICA"))
                 {
                     url = "FRED";
                     string data_id = QuandlCodes.FREDCodes[tick];
                     stringRequest = stringRequest + "/" + url + "/" + data_id + type + code_id + start_date + end_date + frq;
                 }
+                else
+                    return Tuple.Create(result, false);
             }
             else if (QuandlCodes.IMFIndicators.ContainsKey(tick.ToUpper()))
             {
@@ -194,8 +195,8 @@ namespace MelmeTor.RtdServer
             else if (QuandlCodes.userinputedSF1Codes.ContainsKey(field.ToUpper()))
             {
                 // Fundamentals use the frequency as a reporting period and add no frequency
-                // suffix. If the frequency is neither a known period nor "N/A", the bare dataset
-                // path is fetched.
+                // suffix. If the frequency is neither a known period nor "N/A", no data is
+                // returned.
                 if (QuandlCodes.ReportedtimesSF1User.ContainsKey(frequency.ToUpper()))
                 {
                     string reported_time = "";
@@ -212,6 +213,8 @@ namespace MelmeTor.RtdServer
                     stringRequest = stringRequest + @"/SF1/" + tick + "_" + datacode + type + code_id + start_date + end_date;
 
                 }
+                else
+                    return Tuple.Create(result, false);
 
             }
             else if (field.ToUpper() == "QUANDL")
