@@ -23,6 +23,7 @@ namespace MelmeTor.Tests
             Assert.Equal(1.5, (double)aapl.GetValue("change"), 9);
             Assert.Equal(1.5, (double)aapl.GetValue("change in percent"), 9);
             Assert.Equal("--", ((Quote)q["IBM"]).GetValue("change"));   // close 0: no change
+            Assert.Equal("--", new Quote(new System.Collections.Generic.Dictionary<string, object> { { "close", "100" } }).GetValue("change"));   // no last yet
         }
 
         [Fact]
@@ -39,6 +40,7 @@ namespace MelmeTor.Tests
             var bare = (QuoteFutures)UtilsFutures.parseQuoteResponse("QS NQH4|B|T1\r\n")["NQH4"];
             Assert.Equal("--", bare.GetValue("bid"));
             Assert.Equal("--", bare.GetValue("change"));
+            Assert.Equal("--", ((QuoteFutures)UtilsFutures.parseQuoteResponse("QS NQH4|T|Y80\r\n")["NQH4"]).GetValue("change"));   // bare last
         }
 
         [Fact]

@@ -74,7 +74,7 @@ namespace MelmeTor.RtdServer
                 if (this.values["market capitalization"].ToString() != "--" && this.values["market capitalization"].ToString() != "Retrieving Data...")
                     this.values["market capitalization"] = Convert.ToDouble(this.values["market capitalization"]) * 1000000;
 
-                if(this.values["close"].ToString() != "--" && this.values["close"].ToString() != "Retrieving Data..." && Convert.ToDouble(this.values["close"]) != 0)
+                if(this.values["close"].ToString() != "--" && this.values["close"].ToString() != "Retrieving Data..." && this.values["last"].ToString() != "--" && this.values["last"].ToString() != "Retrieving Data..." && Convert.ToDouble(this.values["close"]) != 0)
                 {
                     this.values["change"] = Convert.ToDouble(this.values["last"]) - Convert.ToDouble(this.values["close"]);
                     this.values["change in percent"] = Convert.ToDouble(this.values["change"]) / Convert.ToDouble(this.values["close"]) * 100;

@@ -262,11 +262,10 @@ namespace MelmeTor.RtdServer
                 if (this.values["market capitalization"].ToString() != "--")
                     this.values["market capitalization"] = Convert.ToDouble(this.values["market capitalization"]) * 1000000;
 
-                // Change is derived only when close is present and nonzero. The zero check keeps
-                // the percentage from becoming Infinity or NaN. Whenever close is numeric, last
-                // must be numeric too, or the conversion throws. Example: last 101.5 and close 100
-                // give change 1.5 and a change in percent of 1.5.
-                if (this.values["close"].ToString() != "--" && Convert.ToDouble(this.values["close"]) != 0)
+                // Change is derived only when last and close are present and close is nonzero. The
+                // zero check keeps the percentage from becoming Infinity or NaN. Example: last 101.5
+                // and close 100 give change 1.5 and a change in percent of 1.5.
+                if (this.values["close"].ToString() != "--" && this.values["last"].ToString() != "--" && Convert.ToDouble(this.values["close"]) != 0)
                 {
                     this.values["change"] = Convert.ToDouble(this.values["last"]) - Convert.ToDouble(this.values["close"]);
                     // The change just stored as a double is read back here and divided by close,
