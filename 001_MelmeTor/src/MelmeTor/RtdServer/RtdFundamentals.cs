@@ -20,6 +20,7 @@ namespace MelmeTor.RtdServer
     {
         // Static field to hold quote data globally
         private static Hashtable _data = new Hashtable();
+        private static readonly object _dataLock = new object();
 
         // Dictionary to map Excel topics to data requests
         private readonly Dictionary<int, string> _topics = new Dictionary<int, string>();
@@ -50,6 +51,7 @@ namespace MelmeTor.RtdServer
             object value = new object();
             // New tickers stop being tracked once 1001 symbols are held; later ones still get a
             // topic but no data entry, so refreshes show "--".
+            lock (_dataLock)
             if (!_data.ContainsKey(quote) && _data.Count <= 1000)
             {
                 qi.Add(quote);
@@ -81,6 +83,7 @@ namespace MelmeTor.RtdServer
 
                 // If another topic still subscribes to the same quote — do not unsubscribe
                 var count = _topics.Where(pair => pair.Value.StartsWith(quote + "@")).Select(pair => pair.Key).Count();
+                lock (_dataLock)
                 if (count == 0)
                 {
                     qi.Remove(quote);
@@ -152,8 +155,7 @@ namespace MelmeTor.RtdServer
 
             // Timer used to refresh all quote data periodically
             var timersCallBack = new System.Threading.TimerCallback(qi.RefreshData);
-            // Due time zero fetches at once; after that every 30 seconds on a thread-pool thread,
-            // concurrently with Excel calls touching _data.
+            // Due time zero fetches at once; after that every 30 seconds on a thread-pool thread.
             _dataTimer = new System.Threading.Timer(timersCallBack, null, TimeSpan.FromSeconds(0), TimeSpan.FromSeconds(30));
 
             // Timer used to trigger Excel to pull updated values from RefreshData()
@@ -171,9 +173,10 @@ namespace MelmeTor.RtdServer
         static void OnUpdate(Hashtable data)
         {
             // Null values are skipped so a failed fetch keeps the previous data for that ticker.
-            foreach (DictionaryEntry pair in data)
-                if (pair.Value != null)
-                    _data[pair.Key] = pair.Value;
+            lock (_dataLock)
+                foreach (DictionaryEntry pair in data)
+                    if (pair.Value != null && _data.ContainsKey(pair.Key))
+                        _data[pair.Key] = pair.Value;
         }
 
         // Called when the Excel server is being shut down — stops the timers

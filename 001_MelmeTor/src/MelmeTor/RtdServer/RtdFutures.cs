@@ -25,6 +25,7 @@ namespace MelmeTor.RtdServer
         /// timer thread.
         /// </summary>
         private static Hashtable _data = new Hashtable();
+        private static readonly object _dataLock = new object();
         QuotesInformerFutures qi = null;
 
         public object ConnectData(int TopicID, ref Array Strings, ref bool GetNewValues)
@@ -48,6 +49,7 @@ namespace MelmeTor.RtdServer
             {
                 // New symbols are subscribed only while at most 1000 are held. A placeholder entry
                 // answers "--" until the first fetch.
+                lock (_dataLock)
                 if (!_data.ContainsKey(symbol) && _data.Count <= 1000)
                 {
                     qi.Add(symbol);
@@ -84,6 +86,7 @@ namespace MelmeTor.RtdServer
                 // Remove quote only if it not subscribed by any function
                 var topicCount = _topics.Where(pair => pair.Value.StartsWith(quote + "@")).Select(pair => pair.Key);
 
+                lock (_dataLock)
                 if (topicCount.Count() <= 0)
                 {
                     qi.Remove(quote);
@@ -159,9 +162,10 @@ namespace MelmeTor.RtdServer
         private static void OnUpdate(Hashtable data)
         {
             // Null entries are skipped, so a symbol missing from a response keeps its last values.
-            foreach (DictionaryEntry item in data)
-                if (item.Value != null)
-                    _data[item.Key] = item.Value;
+            lock (_dataLock)
+                foreach (DictionaryEntry item in data)
+                    if (item.Value != null && _data.ContainsKey(item.Key))
+                        _data[item.Key] = item.Value;
         }
 
         public void ServerTerminate()

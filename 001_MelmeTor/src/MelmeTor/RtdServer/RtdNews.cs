@@ -39,6 +39,7 @@ namespace MelmeTor.RtdServer
         /// Data which contains all quotes.
         /// </summary>
         private static Hashtable _data = new Hashtable();
+        private static readonly object _dataLock = new object();
 
         public object ConnectData(int TopicID, ref System.Array Strings, ref bool GetNewValues)
         {
@@ -59,6 +60,7 @@ namespace MelmeTor.RtdServer
             object value = new object();
 
             // if new quote
+            lock (_dataLock)
             if (!_data.ContainsKey(symbol) && _data.Count <= 1000)
             {
                 qi.Add(symbol);
@@ -92,6 +94,7 @@ namespace MelmeTor.RtdServer
 
                 // The symbol stops being fetched only when no other topic still asks for it.
                 var items = _topics.Where(pair => pair.Value.StartsWith(quote + "@")).Select(pair => pair.Key);
+                lock (_dataLock)
                 if (items.Count() <= 0)
                 {
                     qi.Remove(quote);
@@ -181,7 +184,8 @@ namespace MelmeTor.RtdServer
         {
             // Null results are skipped so a symbol missing from a response keeps its previous
             // values.
-            foreach (DictionaryEntry item in data) if (item.Value != null) _data[item.Key] = item.Value;
+            lock (_dataLock)
+                foreach (DictionaryEntry item in data) if (item.Value != null && _data.ContainsKey(item.Key)) _data[item.Key] = item.Value;
         }
 
         public void ServerTerminate()

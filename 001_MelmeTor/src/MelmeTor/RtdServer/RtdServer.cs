@@ -22,6 +22,7 @@ namespace MelmeTor.RtdServer
         private readonly Dictionary<int, string> _topics = new Dictionary<int, string>();
         private QuotesInformer qi = null;
         private static Hashtable _data = new Hashtable();
+        private static readonly object _dataLock = new object();
         private Timer _timer;
         private Timer _dataTimer;
 
@@ -42,6 +43,7 @@ namespace MelmeTor.RtdServer
             //for quote
             if(Utils.isQuote(symbol))
             {
+                lock (_dataLock)
                 if (!_data.ContainsKey(symbol) && _data.Count<=2000)
                 {
                     qi.Add(symbol);
@@ -79,6 +81,7 @@ namespace MelmeTor.RtdServer
             {
                 quote = quote.Split('@')[0];
                 var pair = _topics.Where(pair_ => pair_.Value.StartsWith(quote + "@")).Select(pair_ => pair_.Key);
+                lock (_dataLock)
                 if (pair.Count() <= 0)
                 {
                     qi.Remove(quote);
@@ -132,9 +135,10 @@ namespace MelmeTor.RtdServer
 
         private  static void OnUpdate(Hashtable data)
         {
-            foreach (DictionaryEntry pair in data)
-                if(pair.Value!=null)
-                    _data[pair.Key] = pair.Value;
+            lock (_dataLock)
+                foreach (DictionaryEntry pair in data)
+                    if(pair.Value!=null && _data.ContainsKey(pair.Key))
+                        _data[pair.Key] = pair.Value;
         }
 
         public int ServerStart(Microsoft.Office.Interop.Excel.IRTDUpdateEvent CallbackObject)
