@@ -158,7 +158,7 @@ namespace MelmeTor.Tests
         public void ComputeReturns_CurrentOverNextRow()
         {
             var v = new object[,] { { "Date", "Close" }, { "d3", "150" }, { "d2", "120" }, { "d1", "100" } };
-            var r = UtilsHistorical.computeReturns(v, 3);
+            var r = UtilsHistorical.computeReturns(v, 4);
             Assert.Equal("Date", r[0, 0]);
             Assert.Equal("Returns", r[0, 1]);
             Assert.Equal(0.25, double.Parse((string)r[1, 1]), 6);

@@ -21,9 +21,8 @@ namespace MelmeTor.RtdServer
             int num_cols = values.GetLength(1);
             int num_rows = values.GetLength(0);
             num_cols = num_cols - 1;
-            // The result is allocated as a string array, so storing any cell that is not a string
-            // throws ArrayTypeMismatchException.
-            result = new string[num_rows, num_cols];
+            // The result is allocated as an object array, so cells of any type can be stored.
+            result = new object[num_rows, num_cols];
             for (int i = 0; i < num_rows; i++)
             {
                 for (int j = 0; j < num_cols; j++)
@@ -82,7 +81,7 @@ namespace MelmeTor.RtdServer
             aux[0, 1] = "Returns";
             int i = 1;
 
-            while (i < num_rows)
+            while (i < num_rows - 1)
             {
                 // Return is (current - next) / next; with 110 and 100 the result is 0.1, stored as
                 // text.
