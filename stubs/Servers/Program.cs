@@ -1,4 +1,4 @@
-// Stand-in for the outside data sources that 001_MelmeTor talks to, on loopback only:
+// Stand-in for the outside data sources that MelmeTor talks to, on loopback only:
 // - the quote server: the TCP line protocol that User.cs speaks (AP, AM, QS, NQ, QH, QOM, QO, CE);
 // - the local futures service (QS) that UtilsFutures reaches on PortRTFutures.RTPORT (3099);
 // - one HTTP listener for the fundamentals CSV (UtilsFundamentals.PullFundamentals), the

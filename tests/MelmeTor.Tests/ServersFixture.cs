@@ -1,5 +1,5 @@
 // Test helper: starts stubs/Servers (stand-in data servers) on free loopback ports as a child
-// process and points 001_MelmeTor at it (MELMETOR_* settings, PortRTFutures.RTPORT) before User is
+// process and points MelmeTor at it (MELMETOR_* settings, PortRTFutures.RTPORT) before User is
 // first touched. Test classes that use it join [Collection("Servers")].
 using System;
 using System.Diagnostics;
