@@ -7,7 +7,7 @@ using Xunit;
 
 namespace MelmeTor.Tests
 {
-    /// <summary>The history and analytics library calls (issue 4) against stubs/Servers, behind sign-in.</summary>
+    /// <summary>The history and analytics library calls against stubs/Servers, behind sign-in.</summary>
     [Collection("Servers")]
     public class HistoryTests
     {
