@@ -79,7 +79,7 @@ namespace MelmeTor.Tests
         }
 
         [Fact]
-        public void Quotes_PastTheLimit_Form9ShowsUntilItsOk()
+        public void Quotes_PastTheLimit_ExceedPromptShowsUntilItsOk()
         {
             SignIn();
             var rtd = new RtdQuotes();
@@ -89,7 +89,7 @@ namespace MelmeTor.Tests
             var timer = new System.Windows.Forms.Timer { Interval = 100, Enabled = true };
             timer.Tick += (s, e) =>
             {
-                var form = Application.OpenForms.OfType<Form9>().FirstOrDefault();
+                var form = Application.OpenForms.OfType<ExceedPromptForm>().FirstOrDefault();
                 if (form != null) ((Button)form.Controls.Find(++shown == 1 ? "closeButton" : "okButton", true)[0]).PerformClick();
             };
             Assert.Equal("--", Connect(rtd, 2001, "X1", "last"));

@@ -52,7 +52,7 @@ namespace MelmeTor.RtdServer
                 }
                 else if (_data.Count > 2000 && PortRTFutures.wantToViewExceedPrompt["VIEWER"])
                 {
-                    using(Form9 exceedPrompt = new Form9())
+                    using(ExceedPromptForm exceedPrompt = new ExceedPromptForm())
                     {
                         DialogResult dialogResult = exceedPrompt.ShowDialog();
                         if (dialogResult == System.Windows.Forms.DialogResult.OK)

@@ -1,6 +1,6 @@
 namespace MelmeTor.RtdServer
 {
-    partial class Form9
+    partial class ExceedPromptForm
     {
         private System.ComponentModel.IContainer components = null;
 
@@ -47,7 +47,7 @@ namespace MelmeTor.RtdServer
             this.closeButton.TabIndex = 1;
             this.closeButton.Text = "Close";
             // 
-            // Form9
+            // ExceedPromptForm
             // 
             this.AcceptButton = this.okButton;
             this.CancelButton = this.closeButton;
@@ -58,7 +58,7 @@ namespace MelmeTor.RtdServer
             this.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog;
             this.MaximizeBox = false;
             this.MinimizeBox = false;
-            this.Name = "Form9";
+            this.Name = "ExceedPromptForm";
             this.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen;
             this.Text = "Symbol limit";
             this.ResumeLayout(false);

@@ -6,9 +6,9 @@ namespace MelmeTor.RtdServer
     /// Tells the user that the symbol limit is reached. OK means "don't show this again"; Close
     /// only closes it.
     /// </summary>
-    public partial class Form9 : Form
+    public partial class ExceedPromptForm : Form
     {
-        public Form9()
+        public ExceedPromptForm()
         {
             InitializeComponent();
         }
