@@ -12,8 +12,8 @@ namespace MelmeTor.RtdServer
         /// </summary>
         public static int Weekdays(DateTime dtmStart, DateTime dtmEnd)
         {
-            int intDayOfWeekStart = (int)(dtmStart.DayOfWeek == DayOfWeek.Sunday ? 7 : (int)dtmStart.DayOfWeek);
-            int intDayOfWeekEnd = (int)(dtmEnd.DayOfWeek == DayOfWeek.Sunday ? 7 : (int)dtmEnd.DayOfWeek);
+            int intDayOfWeekStart = dtmStart.DayOfWeek == DayOfWeek.Sunday ? 7 : (int)dtmStart.DayOfWeek;
+            int intDayOfWeekEnd = dtmEnd.DayOfWeek == DayOfWeek.Sunday ? 7 : (int)dtmEnd.DayOfWeek;
             TimeSpan tspDays = dtmEnd - dtmStart;
             // When the end weekday is earlier in the week than the start, the partial span wraps
             // over a weekend, so a different remainder formula applies.

@@ -49,9 +49,8 @@ namespace MelmeTor.RtdServer
                         result = new object[hists.Count + 1, 7];
                     else
                         result = new object[hists.Count + 1, 2];
-                    foreach (Hashtable value in hists)
+                    foreach (Hashtable content in hists)
                     {
-                        Hashtable content = (Hashtable)value;
                         if(field=="")
                         {
                             Console.WriteLine("OK");
@@ -110,9 +109,8 @@ namespace MelmeTor.RtdServer
                             result = new object[hists.Count + 1, 6];
                         else
                             result = new object[hists.Count + 1, 2];
-                        foreach (Hashtable value in hists)
+                        foreach (Hashtable content in hists)
                         {
-                            Hashtable content = (Hashtable)value;
                             // The "VWAP" case can never match here, because that field was already
                             // turned away above.
                             if (field == "" || field == "VWAP")

@@ -30,9 +30,9 @@ namespace MelmeTor.RtdServer
             // is kept but never added to a request.
             string[] words = frequency.Split(delimiterChars);
             string transfor = "";
-            frequency = words[0].ToString();
+            frequency = words[0];
             if (words.Length == 2)
-                transfor = words[1].ToString();
+                transfor = words[1];
             bool OKret = false;
             object[,] result = new object[0, 0];
             // This throws on an empty frequency or one that begins with a separator, because

@@ -162,9 +162,9 @@ namespace MelmeTor.RtdServer
                     // every mapped field is present in each Quote.
                     foreach (string t in onlySecond) {
                         
-                        if (Quote.QuoteTags.ContainsKey(t.ToString()))
+                        if (Quote.QuoteTags.ContainsKey(t))
                         {
-                            var st = Quote.QuoteTags[t.ToString()];
+                            var st = Quote.QuoteTags[t];
 
                             quotesParsed[st] = "N/A";
 

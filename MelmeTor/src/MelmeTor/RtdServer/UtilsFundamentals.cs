@@ -18,9 +18,9 @@ namespace MelmeTor.RtdServer
             {//pull initial fundamentals before main loop
                 for (int i = 0; i < quotes.Count; i++)
                 {
-                    PullResult = PullResult + "QS Symbol," + quotes.ElementAt(i).ToString() + "|";
+                    PullResult = PullResult + "QS Symbol," + quotes.ElementAt(i) + "|";
 
-                    string IdAppender = quotes.ElementAt(i).ToString();
+                    string IdAppender = quotes.ElementAt(i);
                     string FundamentalPullCV1 = (Environment.GetEnvironmentVariable("MELMETOR_XIGNITE_URL") ?? "http://fundamentals.xignite.com") + "/xfundamentals.csv/GetCompanyFundamentalList?IdentifierType=Symbol&Identifier="
                         + IdAppender
                         + FundamentalKeys.requestKey["requestKey"]
