@@ -15,8 +15,7 @@ namespace MelmeTor.RtdServer
         {
             //Pulls COT data from The ICE
 
-            DateTime dateTimeNow; dateTimeNow = new DateTime();
-            dateTimeNow = DateTime.Now;
+            DateTime dateTimeNow = DateTime.Now;
             DateTime chartra_startDay0 = Convert.ToDateTime(startDate);
             DateTime chartra_endDay0 = Convert.ToDateTime(endDate);
             double dateDiff = (chartra_endDay0 - chartra_startDay0).TotalDays;

@@ -199,8 +199,7 @@ namespace MelmeTor.RtdServer
                 // returned.
                 if (QuandlCodes.ReportedtimesSF1User.ContainsKey(frequency.ToUpper()))
                 {
-                    string reported_time = "";
-                    reported_time = QuandlCodes.ReportedtimesSF1User[frequency.ToUpper()];
+                    string reported_time = QuandlCodes.ReportedtimesSF1User[frequency.ToUpper()];
                     reported_time = "_" + QuandlCodes.ReportedTimesSF1[reported_time];
                     string datacode = QuandlCodes.userinputedSF1Codes[field.ToUpper()];
                     datacode = QuandlCodes.SF1Fundamentals[datacode];

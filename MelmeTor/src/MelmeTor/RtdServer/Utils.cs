@@ -74,9 +74,7 @@ namespace MelmeTor.RtdServer
 
                             if (p.Length == 1)
                             {
-                                var value = "--";
-
-                                newsParsed[st] = value.Trim();
+                                newsParsed[st] = "--";
 
                             }
                             else {
@@ -138,8 +136,7 @@ namespace MelmeTor.RtdServer
 
                             if (p.Length == 1)
                             {
-                                var value = "N/A";
-                                quotesParsed[st] = value.Trim();
+                                quotesParsed[st] = "N/A";
                             }
                             else {
                                 var value = p.Substring(1);

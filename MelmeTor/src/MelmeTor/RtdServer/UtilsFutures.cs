@@ -105,8 +105,7 @@ namespace MelmeTor.RtdServer
                             key = QuoteFutures.QuoteTags[key];
                             if (keyValuePair.Length == 1)
                             {
-                                string blankvalue = "--";
-                                quoute[key] = blankvalue.Trim();
+                                quoute[key] = "--";
                             }
                             else
                             {
@@ -124,9 +123,8 @@ namespace MelmeTor.RtdServer
         }
         public static bool isQuote(string quote)
         {
-            System.Text.RegularExpressions.Regex rx = new System.Text.RegularExpressions.Regex(@"^(\w|\-|\:|\ |\.|\\)+$");
             System.Text.RegularExpressions.Regex rxIndex = new System.Text.RegularExpressions.Regex(@"^(\^|\w|\-|\:|\ |\.|\\)+$");
-            // Only the second pattern is used; it also allows '^', as used in index symbols.
+            // The pattern also allows '^', as used in index symbols.
             return rxIndex.IsMatch(quote);
         }
     }
