@@ -113,8 +113,8 @@ namespace MelmeTor.RtdServer
         /// </summary>
         public Hashtable Execute()
         {
-            string financeInfo = User.Instance.NewsInfo(quotes);
-            Hashtable ht = Utils.parseNewsResponse(financeInfo);
+            string newsInfo = User.Instance.NewsInfo(quotes);
+            Hashtable ht = Utils.parseNewsResponse(newsInfo);
 
             // clear list
             quotes.Clear();

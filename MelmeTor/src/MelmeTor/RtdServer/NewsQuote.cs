@@ -85,18 +85,18 @@ namespace MelmeTor.RtdServer
         }
 
         /// <summary>
-        /// Get quote by offset (publisher code, latest news...)
+        /// Get quote by field (publisher code, latest news...)
         /// </summary>
-        /// <param name="offset">Requested key</param>
+        /// <param name="field">Requested key</param>
         /// <returns>Stored value, or -- if the key is unknown</returns>
-        public object GetValue(string offset)
+        public object GetValue(string field)
         {
-            // Stored keys are lower case, so lookups are case-insensitive; a null offset throws
+            // Stored keys are lower case, so lookups are case-insensitive; a null field throws
             // here.
-            offset = offset.ToLower();
-            if (values.ContainsKey(offset))
+            field = field.ToLower();
+            if (values.ContainsKey(field))
             {
-                return values[offset];
+                return values[field];
             }
 
             return "--";

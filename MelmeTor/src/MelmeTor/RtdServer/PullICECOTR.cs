@@ -20,9 +20,9 @@ namespace MelmeTor.RtdServer
             DateTime chartra_endDay0 = Convert.ToDateTime(endDate);
             double dateDiff = (chartra_endDay0 - chartra_startDay0).TotalDays;
 
-            string getThis;
-            int dims1 = 13; //size of how big the array should be, including headings
-            int dims2 = 0;
+            string csvText;
+            int rowCount = 13; //size of how big the array should be, including headings
+            int columnCount = 0;
 
             //if the diff in dates is more than a week,
             //take the number of weeks and times by 12
@@ -31,7 +31,7 @@ namespace MelmeTor.RtdServer
                 // Row count is 12 per whole week in the range plus one heading row, e.g. 20 days
                 // gives 2 weeks and 25 rows.
                 int dimMult = Convert.ToInt32(Math.Floor(dateDiff / 7));
-                dims1 = 12 * dimMult + 1;
+                rowCount = 12 * dimMult + 1;
             }
 
             string chartra_hyperLink = (Environment.GetEnvironmentVariable("MELMETOR_ICE_URL") ?? "https://www.theice.com") + "/publicdocs/futures/COTHist2015.csv";
@@ -54,26 +54,26 @@ namespace MelmeTor.RtdServer
 
                 //simple array procedure
                 StreamReader chartra_rdr = new StreamReader(myStream);
-                getThis = chartra_rdr.ReadToEnd();
+                csvText = chartra_rdr.ReadToEnd();
                 chartra_rdr.Close();
                 myStream.Close();
 
                 //Normalize line breaks to carriage returns
-                getThis = getThis.Replace('\n', '\r');
+                csvText = csvText.Replace('\n', '\r');
                 // Empty entries are removed, so blank lines and CRLF pairs do not create empty
                 // rows.
-                string[] rows = getThis.Split(new[] { '\r' }, StringSplitOptions.RemoveEmptyEntries);
+                string[] rows = csvText.Split(new[] { '\r' }, StringSplitOptions.RemoveEmptyEntries);
 
 
-                dims2 = rows[0].Split(',').Length; //define number of columns
+                columnCount = rows[0].Split(',').Length; //define number of columns
 
-                // Rows beyond the file length raise IndexOutOfRange, since dims1 comes from the
+                // Rows beyond the file length raise IndexOutOfRange, since rowCount comes from the
                 // date range, not the file.
                 if (pullIteration == 1)
-                    outputData = new string[dims1, dims2];
+                    outputData = new string[rowCount, columnCount];
 
                 //break them up into the rows and the coloumns of the data table
-                for (int i = 0; i < dims1; i++)
+                for (int i = 0; i < rowCount; i++)
                 {
                     // On later passes row 0 is skipped, so the heading of the first pass stays.
                     if (pullIteration > 1 && i == 0)
@@ -83,7 +83,7 @@ namespace MelmeTor.RtdServer
 
                     string[] columns = rows[i].Split(',');
 
-                    for (int o = 0; o < dims2; o++)
+                    for (int o = 0; o < columnCount; o++)
                     {
                         // Empty CSV cells are shown as "--" rather than blank strings.
                         if (columns[o] == "")
@@ -99,7 +99,7 @@ namespace MelmeTor.RtdServer
 
                 }
             }
-            if (dims1 > 0 && dims2 > 0)
+            if (rowCount > 0 && columnCount > 0)
             {
                 return Tuple.Create(outputData, true);
             }

@@ -236,17 +236,17 @@ namespace MelmeTor.RtdServer
             responseStream.Close();
             // Both LF and CRLF line endings are split on '\r', and empty lines are dropped.
             readOut = readOut.Replace('\n', '\r');
-            string[] numbers = readOut.Split(new Char[] { '\r' }, StringSplitOptions.RemoveEmptyEntries);
-            int width = numbers.Length;
+            string[] lines = readOut.Split(new Char[] { '\r' }, StringSplitOptions.RemoveEmptyEntries);
+            int rowCount = lines.Length;
             // The column count comes from the header row. Fields are split on plain commas, so
             // quoted values with commas shift the columns, and a row shorter than the header
             // throws.
-            int height = numbers[0].Split(new Char[] { ',' }).Length;
-            result = new string[width, height];
-            for (int x = 0; x < width; x++)
+            int columnCount = lines[0].Split(new Char[] { ',' }).Length;
+            result = new string[rowCount, columnCount];
+            for (int x = 0; x < rowCount; x++)
             {
-                string[] parse = numbers[x].Split(new Char[] { ',' });
-                for (int y = 0; y < height; y++)
+                string[] parse = lines[x].Split(new Char[] { ',' });
+                for (int y = 0; y < columnCount; y++)
                 {
                     // Empty CSV cells are shown as "--".
                     if (parse[y] == "")
@@ -255,7 +255,7 @@ namespace MelmeTor.RtdServer
                         result[x, y] = parse[y];
                 }
             }
-            if (width > 0 && height > 0)
+            if (rowCount > 0 && columnCount > 0)
                 return Tuple.Create(result, true);
             else
                 return Tuple.Create(result, false);

@@ -95,12 +95,12 @@ namespace MelmeTor.RtdServer
             return output;
         }
 
-        public object GetValue(string offset)
+        public object GetValue(string field)
         {
-            offset = offset.ToLower();
-            if (values.ContainsKey(offset))
+            field = field.ToLower();
+            if (values.ContainsKey(field))
             {
-                return values[offset];
+                return values[field];
             }
             else return "--";
         }

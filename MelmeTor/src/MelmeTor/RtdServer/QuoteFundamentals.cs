@@ -342,11 +342,11 @@ namespace MelmeTor.RtdServer {
 			// Title-casing follows the current thread's culture, so the displayed names can differ
 			// between cultures. Each value's own ToString can also format numbers and dates by
 			// that culture, for example with a comma as the decimal separator.
-			CultureInfo cults = System.Threading.Thread.CurrentThread.CurrentCulture;
+			CultureInfo culture = System.Threading.Thread.CurrentThread.CurrentCulture;
 			// TextInfo.ToTitleCase upper-cases the first letter of each word and lower-cases the
 			// rest. Because the keys are already lower case, "p/e ratio" becomes "P/E Ratio" and
 			// "ltm revenue" becomes "Ltm Revenue".
-			TextInfo tinfo = cults.TextInfo;
+			TextInfo tinfo = culture.TextInfo;
 
 			// The text grows by repeated concatenation across roughly three hundred fields. Each
 			// step copies the whole string built so far.
@@ -369,16 +369,16 @@ namespace MelmeTor.RtdServer {
 		/// matched directly against the stored keys. Aliases in Keys and feed tags in QuoteTags are
 		/// not consulted here, so a caller holding an alias must translate it first.
 		/// </summary>
-		public object GetValue( string offset ) {
+		public object GetValue( string field ) {
 			// Lower-casing lets "Dividend Rate" and "dividend rate" match the same stored key. A
-			// null offset throws here. ToLower uses the current culture's casing rules.
-			offset = offset.ToLower();
+			// null field throws here. ToLower uses the current culture's casing rules.
+			field = field.ToLower();
 			// A field that exists but has not yet been delivered returns its "Retrieving Data"
 			// placeholder, not "--".
-			if ( this.values.ContainsKey( offset ) ) {
+			if ( this.values.ContainsKey( field ) ) {
 				// The returned object is the stored value itself, so it may be a string, a number
 				// or any other type the feed supplied.
-				return this.values[ offset ];
+				return this.values[ field ];
 			} else {
 				// "--" marks a name that has no field at all. This keeps an unknown name distinct
 				// from a known field that is still waiting for data.

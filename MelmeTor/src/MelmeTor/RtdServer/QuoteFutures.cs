@@ -279,14 +279,14 @@ namespace MelmeTor.RtdServer
         /// <summary>
         /// Lowercases the field name, so any casing of a canonical name matches. Aliases are not
         /// resolved here, so callers must map them through Keys first. Names that are not stored
-        /// return "--". A null offset throws NullReferenceException.
+        /// return "--". A null field throws NullReferenceException.
         /// </summary>
-        public object GetValue(string offset)
+        public object GetValue(string field)
         {
-            offset = offset.ToLower();
-            if (values.ContainsKey(offset))
+            field = field.ToLower();
+            if (values.ContainsKey(field))
             {
-                return values[offset];
+                return values[field];
             }
             else
                 return "--";

@@ -9,7 +9,7 @@ namespace MelmeTor.RtdServer
     {
         public delegate void UpdateHandler(Hashtable data);
         private static object isActive = new object();
-        private UpdateHandler am;
+        private UpdateHandler onUpdate;
         private List<string> quotes = null;
 
         public QuotesInformer(IEnumerable<string> quotes)
@@ -40,7 +40,7 @@ namespace MelmeTor.RtdServer
                 QuoteInfoBuilder qib = QuoteInfoBuilder.Create();
                 qib.AddQuotes(quotes);
                 Hashtable data = qib.Execute();                
-                am(data);
+                onUpdate(data);
               
             }
             catch(Exception exc)
@@ -59,11 +59,11 @@ namespace MelmeTor.RtdServer
             {
                 UpdateHandler original;
                 UpdateHandler combined;
-                original = am;
+                original = onUpdate;
                 do
                 {
                     combined = original;
-                    original = System.Threading.Interlocked.CompareExchange<UpdateHandler>(ref am,
+                    original = System.Threading.Interlocked.CompareExchange<UpdateHandler>(ref onUpdate,
                         (UpdateHandler)System.Delegate.Combine(combined, value), combined);
                 }
                 while ((object)original != (object)combined);
@@ -72,11 +72,11 @@ namespace MelmeTor.RtdServer
             {
                 UpdateHandler original;
                 UpdateHandler removed;
-                original = am;
+                original = onUpdate;
                 do
                 {
                     removed = original;
-                    original = System.Threading.Interlocked.CompareExchange<UpdateHandler>(ref am,
+                    original = System.Threading.Interlocked.CompareExchange<UpdateHandler>(ref onUpdate,
                         (UpdateHandler)System.Delegate.Remove(removed, value), removed);
 
                 }

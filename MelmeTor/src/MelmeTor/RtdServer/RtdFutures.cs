@@ -84,10 +84,10 @@ namespace MelmeTor.RtdServer
             {
                 quote = quote.Split('@')[0];
                 // Remove quote only if it not subscribed by any function
-                var topicCount = _topics.Where(pair => pair.Value.StartsWith(quote + "@")).Select(pair => pair.Key);
+                var remainingTopics = _topics.Where(pair => pair.Value.StartsWith(quote + "@")).Select(pair => pair.Key);
 
                 lock (_dataLock)
-                if (topicCount.Count() <= 0)
+                if (remainingTopics.Count() <= 0)
                 {
                     qi.Remove(quote);
                     _data.Remove(quote);

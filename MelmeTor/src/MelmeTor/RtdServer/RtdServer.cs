@@ -31,11 +31,11 @@ namespace MelmeTor.RtdServer
             GetNewValues = true;
 
             string symbol = Strings.GetValue(0).ToString().Trim().ToUpper();
-            string offset = Strings.GetValue(1).ToString().Trim().ToLower();
+            string field = Strings.GetValue(1).ToString().Trim().ToLower();
 
-            if (Quote.Keys.ContainsKey(offset))
+            if (Quote.Keys.ContainsKey(field))
             {
-                offset = Quote.Keys[offset];
+                field = Quote.Keys[field];
             }
 
             string id = string.Empty;
@@ -61,8 +61,8 @@ namespace MelmeTor.RtdServer
                         }
                     }
                 }
-                id = string.Format("{0}@{1}", symbol, offset);
-                result = _data.ContainsKey(symbol) ? ((Quote)_data[symbol]).GetValue(offset) : "--";                
+                id = string.Format("{0}@{1}", symbol, field);
+                result = _data.ContainsKey(symbol) ? ((Quote)_data[symbol]).GetValue(field) : "--";                
             }            
             else
             {
@@ -80,9 +80,9 @@ namespace MelmeTor.RtdServer
             if (quote.Contains("@"))
             {
                 quote = quote.Split('@')[0];
-                var pair = _topics.Where(pair_ => pair_.Value.StartsWith(quote + "@")).Select(pair_ => pair_.Key);
+                var remainingTopics = _topics.Where(pair => pair.Value.StartsWith(quote + "@")).Select(pair => pair.Key);
                 lock (_dataLock)
-                if (pair.Count() <= 0)
+                if (remainingTopics.Count() <= 0)
                 {
                     qi.Remove(quote);
                     _data.Remove(quote);

@@ -129,11 +129,11 @@ namespace MelmeTor.RtdServer
                 
         }
 
-        public string QuotesOptionChain(string test)
+        public string QuotesOptionChain(string symbol)
         {
             TcpClient quoteClient = new TcpClient();
             TcpClient quoteClient2 = new TcpClient();
-            string bcd = "";
+            string optionChain = "";
             quoteClient.NoDelay = true;
             string availability = string.Empty;
             quoteClient.Connect(HOST, PORT);
@@ -150,21 +150,21 @@ namespace MelmeTor.RtdServer
                     if (authResponse.Contains("OK"))
                     {
                         Console.WriteLine("Reached");
-                        qStream.WriteLine("QOM" + test);
+                        qStream.WriteLine("QOM" + symbol);
                         availability = qStream.ReadLine();
 
                         string[] arr = availability.Split('|');
                         for (int i = 1; i < arr.Length; i++)
                         {                            
-                            string command = "QO " + test + ":" + arr[i];
+                            string command = "QO " + symbol + ":" + arr[i];
                             qStream.WriteLine(command);
                             if (i == 1)
                             {
-                                bcd += qStream.ReadLine().Substring(4 + test.Length);
+                                optionChain += qStream.ReadLine().Substring(4 + symbol.Length);
                             }
                             else
                             {
-                                bcd += "|" + qStream.ReadLine().Substring(4 + test.Length);
+                                optionChain += "|" + qStream.ReadLine().Substring(4 + symbol.Length);
                             }
 
 
@@ -188,7 +188,7 @@ namespace MelmeTor.RtdServer
                 quoteClient.Close();
             }
 
-            return bcd;
+            return optionChain;
         }
 
 

@@ -150,14 +150,14 @@ namespace MelmeTor.RtdServer
 
                     // The trailing '|' leaves an empty last entry, which matches nothing in
                     // AllKeys and so does no harm to the set difference.
-                    string[] tickers = rcvd_keys.Split('|');
+                    string[] receivedKeys = rcvd_keys.Split('|');
                     // Subtract with the second set.
-                    IEnumerable<string> onlySecond =
-                        AllKeys.Except(tickers);
+                    IEnumerable<string> missingKeys =
+                        AllKeys.Except(receivedKeys);
 
                     // Tags in AllKeys that never appeared on the line are filled with "N/A", so
                     // every mapped field is present in each Quote.
-                    foreach (string t in onlySecond) {
+                    foreach (string t in missingKeys) {
                         
                         if (Quote.QuoteTags.ContainsKey(t))
                         {

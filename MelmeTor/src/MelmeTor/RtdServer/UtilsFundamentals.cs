@@ -123,10 +123,10 @@ namespace MelmeTor.RtdServer
                     // Handle "not found" error in symbol matching
                     if (row.Contains("==="))
                     {
-                        var symbol = FundamentalKeys.requestKey["requestKey"];
+                        var requestKey = FundamentalKeys.requestKey["requestKey"];
                         // The request key is read as a comma-separated list of names, each looked
                         // up in QuoteTags.
-                        var requestVal = symbol.Split(',', '=');
+                        var requestVal = requestKey.Split(',', '=');
                         // Assumes the first field contains a comma; otherwise queryVal[1] throws.
                         var queryVal = fields[0].Split(',');
                         string quoteName = queryVal[0].Trim();
