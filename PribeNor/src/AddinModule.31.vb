@@ -21,7 +21,7 @@ Partial Public Class AddinModule
         Dim constructor As String = ""
         Dim removeDates As String = ""
         Dim reverse As String = ""
-        Dim tpos As String = ""
+        Dim transpose As String = ""
         Dim removeHeaders As String = ""
         Dim formulaStart As String = ""
         Dim formulaEnd As String = ""
@@ -50,7 +50,7 @@ Partial Public Class AddinModule
                 End If
 
                 If AdxRibbonCheckBox3.Pressed = True Then
-                    tpos = ",""Transpose=TRUE"""
+                    transpose = ",""Transpose=TRUE"""
                 End If
 
                 If AdxRibbonCheckBox4.Pressed = True Then
@@ -70,12 +70,12 @@ Partial Public Class AddinModule
                 ' upper-cased, then the literal "AAPL" when both are empty.
                 If String.IsNullOrEmpty(tick) Then
                     If String.IsNullOrEmpty(AdxRibbonEditBox1.Text) Then
-                        constructor = "=" & formulaStart & "Estimates(""AAPL"",""" & field & """,""" & startDate & """,""" & endDate & """,""" & frequency & """" & removeDates & reverse & tpos & removeHeaders & ")" & formulaEnd
+                        constructor = "=" & formulaStart & "Estimates(""AAPL"",""" & field & """,""" & startDate & """,""" & endDate & """,""" & frequency & """" & removeDates & reverse & transpose & removeHeaders & ")" & formulaEnd
                     Else
-                        constructor = "=" & formulaStart & "Estimates(""" & AdxRibbonEditBox1.Text.ToUpper & """,""" & field & """,""" & startDate & """,""" & endDate & """,""" & frequency & """" & removeDates & reverse & tpos & removeHeaders & ")" & formulaEnd
+                        constructor = "=" & formulaStart & "Estimates(""" & AdxRibbonEditBox1.Text.ToUpper & """,""" & field & """,""" & startDate & """,""" & endDate & """,""" & frequency & """" & removeDates & reverse & transpose & removeHeaders & ")" & formulaEnd
                     End If
                 Else
-                    constructor = "=" & formulaStart & "Estimates(""" & tick & """,""" & field & """,""" & startDate & """,""" & endDate & """,""" & frequency & """" & removeDates & reverse & tpos & removeHeaders & ")" & formulaEnd
+                    constructor = "=" & formulaStart & "Estimates(""" & tick & """,""" & field & """,""" & startDate & """,""" & endDate & """,""" & frequency & """" & removeDates & reverse & transpose & removeHeaders & ")" & formulaEnd
                 End If
             End If
             ' The formula travels through the clipboard rather than being assigned to the cell.
@@ -120,7 +120,7 @@ Partial Public Class AddinModule
     End Sub
 
 
-    Public Sub calendarsPrint(ByVal calendarType As String, Optional ByVal optional1 As String = "")
+    Public Sub calendarsPrint(ByVal calendarType As String, Optional ByVal optionalArgs As String = "")
         ''Create constructor string'''''''''''''''''''''''''''''''
         Dim constructor As String = ""
         Try
@@ -128,11 +128,11 @@ Partial Public Class AddinModule
                 If ExcelApp.ActiveCell.HasArray Then
                     ExcelApp.ActiveCell.CurrentArray.Clear()
                 End If
-                ' optional1 is appended raw after the closing quote of calendarType. It must
+                ' optionalArgs is appended raw after the closing quote of calendarType. It must
                 ' therefore begin with a comma and carry its own quotes. Example: calendarType T
-                ' with optional1 ,"X" gives =Calendar("T","X"). An empty optional1 gives
+                ' with optionalArgs ,"X" gives =Calendar("T","X"). An empty optionalArgs gives
                 ' =Calendar("T").
-                constructor = "=Calendar(""" & calendarType & """" & optional1 & ")"
+                constructor = "=Calendar(""" & calendarType & """" & optionalArgs & ")"
                 My.Computer.Clipboard.SetText(constructor)
                 ExcelApp.ActiveCell.PasteSpecial(XlPasteType.xlPasteAll, XlPasteSpecialOperation.xlPasteSpecialOperationNone)
                 My.Computer.Clipboard.Clear()
@@ -260,10 +260,9 @@ Partial Public Class AddinModule
         wb.Show()
     End Sub
     Private Sub AdxRibbonButton52_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton52.OnClick
-        Dim ie As String = "https://www.vendor.example"
         ' Process.Start with a URL opens the system default browser, not the add-in's own browser
         ' window.
-        Process.Start(ie)
+        Process.Start("https://www.vendor.example")
     End Sub
     Private Sub AdxRibbonButton54_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton54.OnClick
         Dim wb As WebBrowser = New WebBrowser
@@ -338,30 +337,24 @@ Partial Public Class AddinModule
         HistoricalDataConstructor("", AdxRibbonButton390.Caption, fiveMonthsAgo, todaysDate, "Daily", "")
     End Sub
     Private Sub AdxRibbonButton383_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton383.OnClick
-        ' remainder is passed as extra argument text. It starts with a comma and holds its own
+        ' The last argument is extra argument text. It starts with a comma and holds its own
         ' quotes, the same shape as the options in EstimatesConstructor.
-        Dim remainder As String = ",""Find=High"""
-        HistoricalDataConstructor("", "Close", fiveMonthsAgo, todaysDate, "Daily", remainder)
+        HistoricalDataConstructor("", "Close", fiveMonthsAgo, todaysDate, "Daily", ",""Find=High""")
     End Sub
     Private Sub AdxRibbonButton384_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton384.OnClick
-        Dim remainder As String = ",""Find=Low"""
-        HistoricalDataConstructor("", "Low", fiveMonthsAgo, todaysDate, "Daily", remainder)
+        HistoricalDataConstructor("", "Low", fiveMonthsAgo, todaysDate, "Daily", ",""Find=Low""")
     End Sub
     Private Sub AdxRibbonButton385_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton385.OnClick
-        Dim remainder As String = ",""Find=High"""
-        HistoricalDataConstructor("", "High", fiveMonthsAgo, todaysDate, "Daily", remainder)
+        HistoricalDataConstructor("", "High", fiveMonthsAgo, todaysDate, "Daily", ",""Find=High""")
     End Sub
     Private Sub AdxRibbonButton386_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton386.OnClick
-        Dim remainder As String = ",""Transformation=Average"""
-        HistoricalDataConstructor("", "Volume", fiveMonthsAgo, todaysDate, "Daily", remainder)
+        HistoricalDataConstructor("", "Volume", fiveMonthsAgo, todaysDate, "Daily", ",""Transformation=Average""")
     End Sub
     Private Sub AdxRibbonButton387_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton387.OnClick
-        Dim remainder As String = ",""Transformation=Average"""
-        HistoricalDataConstructor("", "Dividends", fiveMonthsAgo, todaysDate, "Daily", remainder)
+        HistoricalDataConstructor("", "Dividends", fiveMonthsAgo, todaysDate, "Daily", ",""Transformation=Average""")
     End Sub
     Private Sub AdxRibbonButton394_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton394.OnClick
-        Dim remainder As String = ",""Transformation=StdDev"""
-        HistoricalDataConstructor("", "Close", fiveMonthsAgo, todaysDate, "Daily", remainder)
+        HistoricalDataConstructor("", "Close", fiveMonthsAgo, todaysDate, "Daily", ",""Transformation=StdDev""")
     End Sub
     ''Intraday
     Private Sub AdxRibbonButton986_OnClick(ByVal sender As Object, ByVal control As AddinExpress.MSO.IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton986.OnClick

@@ -115,30 +115,28 @@ Partial Public Class AddinModule
     ''' </summary>
     Private Sub AdxRibbonButton366_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean)
         If Not ExcelApp.ActiveCell.MergeCells Then
-            Dim depth As String
+            Dim formula As String
             Dim freeze As String
             freeze = ControlChars.Quote & "FREEZE=TRUE" & ControlChars.Quote
             Try
-                depth = ExcelApp.ActiveCell.Formula.ToString
+                formula = ExcelApp.ActiveCell.Formula.ToString
                 ' The freeze check upper-cases the formula and compares it with the quoted
                 ' FREEZE=TRUE, so any letter case of an existing freeze argument counts as
                 ' present. The Length > 1 test keeps empty cells, which give an empty formula
                 ' string, out of both branches.
-                If depth.Length > 1 And depth.Contains("RealtimeData") And Not depth.ToUpper.Contains(freeze) And Not ExcelApp.ActiveCell.HasArray Then
+                If formula.Length > 1 And formula.Contains("RealtimeData") And Not formula.ToUpper.Contains(freeze) And Not ExcelApp.ActiveCell.HasArray Then
                     Dim strFunction As String
                     ' Drops the final character, taken to be the closing parenthesis, so the new
                     ' argument goes inside the call. For example, =RealtimeData("A","B") becomes
                     ' =RealtimeData("A","B","Freeze=True").
-                    strFunction = depth.Substring(0, depth.Length - 1)
-                    Dim sType As String
-                    sType = strFunction & "," & ControlChars.Quote & "Freeze=True" & ControlChars.Quote & ")"
+                    strFunction = formula.Substring(0, formula.Length - 1)
                     ' The new formula reaches the cell through the clipboard and PasteSpecial, not
                     ' by assigning Formula. Whatever the user had on the clipboard is overwritten
                     ' here and cleared after the paste.
-                    My.Computer.Clipboard.SetText(sType)
+                    My.Computer.Clipboard.SetText(strFunction & "," & ControlChars.Quote & "Freeze=True" & ControlChars.Quote & ")")
                     ExcelApp.ActiveCell.PasteSpecial(Excel.XlPasteType.xlPasteAll, Excel.XlPasteSpecialOperation.xlPasteSpecialOperationNone)
                     My.Computer.Clipboard.Clear()
-                ElseIf depth.Length > 1 And depth.Contains("RealtimeData") And depth.ToUpper.Contains(freeze) And Not ExcelApp.ActiveCell.HasArray Then
+                ElseIf formula.Length > 1 And formula.Contains("RealtimeData") And formula.ToUpper.Contains(freeze) And Not ExcelApp.ActiveCell.HasArray Then
                     Dim strFunction As String
                     ' Removal assumes the formula ends exactly with ,"Freeze=True"). That tail is
                     ' 15 characters: comma, quote, 11 letters, quote, parenthesis. The closing
@@ -146,10 +144,8 @@ Partial Public Class AddinModule
                     ' but this cut does not check what it removes. If the freeze argument is
                     ' written another way or is not last, other characters of the formula are
                     ' lost.
-                    strFunction = depth.Substring(0, depth.Length - 15)
-                    Dim sType As String
-                    sType = strFunction & ")"
-                    My.Computer.Clipboard.SetText(sType)
+                    strFunction = formula.Substring(0, formula.Length - 15)
+                    My.Computer.Clipboard.SetText(strFunction & ")")
                     ExcelApp.ActiveCell.PasteSpecial(Excel.XlPasteType.xlPasteAll, Excel.XlPasteSpecialOperation.xlPasteSpecialOperationNone)
                     My.Computer.Clipboard.Clear()
                 End If
@@ -314,15 +310,13 @@ Partial Public Class AddinModule
         ' The extra argument text starts with its own comma and carries its own quotes, so it can
         ' be appended as a further argument as it stands. Dropping the leading comma would join it
         ' onto the previous argument.
-        Dim strType As String = ",""Find=DateOfLow"""
         ' The field "Low" pairs with Find=DateOfLow. The High button below uses the same
         ' five-month daily window with the matching field.
-        HistoricalDataConstructor("", "Low", fiveMonthsAgo, todaysDate, "Daily", strType)
+        HistoricalDataConstructor("", "Low", fiveMonthsAgo, todaysDate, "Daily", ",""Find=DateOfLow""")
     End Sub
 
     Private Sub AdxRibbonButton1002_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1002.OnClick
-        Dim strType As String = ",""Find=DateOfHigh"""
-        HistoricalDataConstructor("", "High", fiveMonthsAgo, todaysDate, "Daily", strType)
+        HistoricalDataConstructor("", "High", fiveMonthsAgo, todaysDate, "Daily", ",""Find=DateOfHigh""")
     End Sub
 
 
@@ -526,13 +520,11 @@ Partial Public Class AddinModule
     Private Sub AdxRibbonButton362_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton362.OnClick
         ' Both valuation buttons use the same fixed option symbol and differ only in the model
         ' name passed to CopyRealtime.
-        Dim price As String = "O:AAPL\17A20\125 .0"
-        CopyRealtime("black scholes theoretical value", price, False, "")
+        CopyRealtime("black scholes theoretical value", "O:AAPL\17A20\125 .0", False, "")
     End Sub
 
     Private Sub AdxRibbonButton1044_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton1044.OnClick
-        Dim price As String = "O:AAPL\17A20\125 .0"
-        CopyRealtime("binomial tree theoretical value", price, False, "")
+        CopyRealtime("binomial tree theoretical value", "O:AAPL\17A20\125 .0", False, "")
     End Sub
 
     Private Sub AdxRibbonCheckBox12_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonCheckBox12.OnClick
@@ -554,9 +546,9 @@ Partial Public Class AddinModule
     End Sub
 
     Private Sub AdxRibbonEditBox1_OnChange(sender As Object, Control As AddinExpress.MSO.IRibbonControl, text As String) Handles AdxRibbonEditBox1.OnChange
-        ' The text is read from the control cast to ADXRibbonCustomComboBox rather than from the
-        ' text parameter. It is stored in inputName before changeText is called.
-        inputName = CType(AdxRibbonEditBox1, AddinExpress.MSO.ADXRibbonCustomComboBox).Text
+        ' The text is read from the control rather than from the text parameter. It is stored in
+        ' inputName before changeText is called.
+        inputName = AdxRibbonEditBox1.Text
         changeText(inputName)
     End Sub
 

@@ -294,7 +294,7 @@ Partial Public Class AddinModule
         ' holding msft, the argument becomes MSFT","ListType=Similar Stocks. It forms two
         ' well-formed quoted arguments only if the template puts a quote on each side. An empty
         ' box is not checked, so a blank ticker goes through as ","ListType=Similar Stocks.
-        createFunctionAndInputs("MNChains", CType(AdxRibbonEditBox1, AddinExpress.MSO.ADXRibbonCustomComboBox).Text.ToUpper & """,""ListType=Similar Stocks")
+        createFunctionAndInputs("MNChains", AdxRibbonEditBox1.Text.ToUpper & """,""ListType=Similar Stocks")
     End Sub
 
     ''' <summary>

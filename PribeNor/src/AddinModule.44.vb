@@ -4,8 +4,8 @@ Partial Public Class AddinModule
     Inherits ADXAddinModule
 
     ''' <summary>
-    ''' This holds either an empty string or a fragment that starts with a comma. Only the
-    ''' price-adjustment-off checkbox sets it.
+    ''' This holds either an empty string or a fragment that starts with a comma. The adjustment
+    ''' check boxes set it.
     ''' </summary>
     Private adjustmentFactor As String
     ''' <summary>
@@ -145,22 +145,19 @@ Partial Public Class AddinModule
         ' The doubled quotes give the text , "Transpose=True","RemoveArrayHeaders=True": two
         ' quoted arguments led by a comma, so the fragment can follow the other formula arguments
         ' without a separator of its own.
-        Dim transpose As String = ", ""Transpose=True"",""RemoveArrayHeaders=True"""
-        HistoricalDataConstructor("", AdxRibbonButton1080.Caption, oneYearAgo, todaysDate, "Quarterly", transpose)
+        HistoricalDataConstructor("", AdxRibbonButton1080.Caption, oneYearAgo, todaysDate, "Quarterly", ", ""Transpose=True"",""RemoveArrayHeaders=True""")
 
     End Sub
 
     Private Sub AdxRibbonButton1081_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1081.OnClick
 
-        Dim transpose As String = ", ""Transpose=True"",""RemoveArrayHeaders=True"""
-        HistoricalDataConstructor("", AdxRibbonButton1081.Caption, oneYearAgo, todaysDate, "Quarterly", transpose)
+        HistoricalDataConstructor("", AdxRibbonButton1081.Caption, oneYearAgo, todaysDate, "Quarterly", ", ""Transpose=True"",""RemoveArrayHeaders=True""")
 
     End Sub
 
     Private Sub AdxRibbonButton1082_OnClick(sender As Object, control As IRibbonControl, ByVal pressed As Boolean) Handles AdxRibbonButton1082.OnClick
 
-        Dim transpose As String = ", ""Transpose=True"",""RemoveArrayHeaders=True"""
-        HistoricalDataConstructor("", AdxRibbonButton1082.Caption, oneYearAgo, todaysDate, "Quarterly", transpose)
+        HistoricalDataConstructor("", AdxRibbonButton1082.Caption, oneYearAgo, todaysDate, "Quarterly", ", ""Transpose=True"",""RemoveArrayHeaders=True""")
 
     End Sub
 
