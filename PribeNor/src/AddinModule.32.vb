@@ -224,13 +224,11 @@ Partial Public Class AddinModule
 
     Private Sub AdxRibbonButton838_OnClick(sender As Object, control As IRibbonControl, pressed As Boolean) Handles AdxRibbonButton838.OnClick
 
-        Dim vwapwizard As New VWAPWizard, choice As Boolean
+        Dim vwapwizard As New VWAPWizard
 
         ' Any result other than OK, including closing the window, returns before the sheet or
         ' the clipboard is touched.
-        choice = vwapwizard.ShowDialog = DialogResult.OK
-
-        If choice Then
+        If vwapwizard.ShowDialog = DialogResult.OK Then
         Else
             Exit Sub
         End If
@@ -238,36 +236,34 @@ Partial Public Class AddinModule
         ' ToShortDateString follows the current culture, so the date text in the formula changes
         ' with regional settings. 4 March 2016 becomes 3/4/2016 under en-US and 04/03/2016 under
         ' en-GB.
-        Dim startTimeTextBox = vwapwizard.DateTimePicker1.Value.ToShortDateString
-        Dim endTimeTextBox = vwapwizard.DateTimePicker2.Value.ToShortDateString
+        Dim startDate = vwapwizard.DateTimePicker1.Value.ToShortDateString
+        Dim endDate = vwapwizard.DateTimePicker2.Value.ToShortDateString
         ' SelectedItem is Nothing when no entry was picked, and GetItemText then gives an empty
         ' string. An unpicked hour or minute therefore leaves only the colon in the time part.
-        Dim startTimeHourTextBox As String = vwapwizard.ComboBox1.GetItemText(vwapwizard.ComboBox1.SelectedItem)
-        Dim startTimeMinuteTextBox As String = vwapwizard.ComboBox3.GetItemText(vwapwizard.ComboBox3.SelectedItem)
-        Dim endTimeHourTextBox As String = vwapwizard.ComboBox2.GetItemText(vwapwizard.ComboBox2.SelectedItem)
-        Dim endTimeMinuteTextBox = vwapwizard.ComboBox4.GetItemText(vwapwizard.ComboBox4.SelectedItem)
+        Dim startHour As String = vwapwizard.ComboBox1.GetItemText(vwapwizard.ComboBox1.SelectedItem)
+        Dim startMinute As String = vwapwizard.ComboBox3.GetItemText(vwapwizard.ComboBox3.SelectedItem)
+        Dim endHour As String = vwapwizard.ComboBox2.GetItemText(vwapwizard.ComboBox2.SelectedItem)
+        Dim endMinute = vwapwizard.ComboBox4.GetItemText(vwapwizard.ComboBox4.SelectedItem)
 
-        Dim periodicityTextBox = vwapwizard.TextBox2.Text
-
-        Dim comboBox As String = vwapwizard.ComboBox5.GetItemText(vwapwizard.ComboBox5.SelectedItem)
+        Dim periodUnit As String = vwapwizard.ComboBox5.GetItemText(vwapwizard.ComboBox5.SelectedItem)
 
         ' The suffix is appended to the typed count: "5" with Intraday (minutes) gives "5M", and
         ' with Daily gives "5D". The item text must match one of the three strings exactly apart
         ' from letter case. Any other choice leaves the bare number with no suffix.
-        Dim periodicityList As String = periodicityTextBox
-        If comboBox.ToUpper = "DAILY" Then
-            periodicityList = periodicityList & "D"
+        Dim periodicity As String = vwapwizard.TextBox2.Text
+        If periodUnit.ToUpper = "DAILY" Then
+            periodicity = periodicity & "D"
 
-        ElseIf comboBox.ToUpper = "INTRADAY (MINUTES)" Then
-            periodicityList = periodicityList & "M"
+        ElseIf periodUnit.ToUpper = "INTRADAY (MINUTES)" Then
+            periodicity = periodicity & "M"
 
-        ElseIf comboBox.ToUpper = "INTRADAY (SECONDS)" Then
-            periodicityList = periodicityList & "S"
+        ElseIf periodUnit.ToUpper = "INTRADAY (SECONDS)" Then
+            periodicity = periodicity & "S"
         End If
 
         ' The ticker goes between quotes exactly as typed, so it must not contain a double quote
         ' or the pasted formula will not parse.
-        Dim tickerTextBox = vwapwizard.TextBox1.Text
+        Dim ticker = vwapwizard.TextBox1.Text
 
         ' This is the same array removal as in AdxRibbonButton360. This handler has no Try, so a
         ' failure here or in the paste leaves the handler as an exception.
@@ -278,8 +274,8 @@ Partial Public Class AddinModule
         ' Example: ticker IBM, both pickers on 4 March 2016 in a US culture, hours 9 and 16,
         ' minutes 30 and 00, and count 5 with Intraday (minutes). These build
         ' =VWAPCalculator("IBM","3/4/2016 9:30","3/4/2016 16:00" ,"5M").
-        My.Computer.Clipboard.SetText("=VWAPCalculator(" & Chr(34) & tickerTextBox & Chr(34) & "," & Chr(34) & startTimeTextBox & " " & startTimeHourTextBox & ":" & startTimeMinuteTextBox & Chr(34) & "," & Chr(34) & endTimeTextBox _
-        & " " & endTimeHourTextBox & ":" & endTimeMinuteTextBox & Chr(34) & " ," & Chr(34) & periodicityList & Chr(34) & ")")
+        My.Computer.Clipboard.SetText("=VWAPCalculator(" & Chr(34) & ticker & Chr(34) & "," & Chr(34) & startDate & " " & startHour & ":" & startMinute & Chr(34) & "," & Chr(34) & endDate _
+        & " " & endHour & ":" & endMinute & Chr(34) & " ," & Chr(34) & periodicity & Chr(34) & ")")
 
         ExcelApp.ActiveCell.PasteSpecial(Excel.XlPasteType.xlPasteAll, Excel.XlPasteSpecialOperation.xlPasteSpecialOperationNone)
         My.Computer.Clipboard.Clear()

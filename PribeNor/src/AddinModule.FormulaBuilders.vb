@@ -26,7 +26,7 @@ Partial Public Class AddinModule
         Dim constructor As String = ""
         Dim removeDates As String = ""
         Dim reverse As String = ""
-        Dim tpos As String = ""
+        Dim transpose As String = ""
         Dim removeHeaders As String = ""
         Dim formulaStart As String = ""
         Dim formulaEnd As String = ""
@@ -47,7 +47,7 @@ Partial Public Class AddinModule
                 End If
 
                 If AdxRibbonCheckBox3.Pressed = True Then
-                    tpos = ",""Transpose=TRUE"""
+                    transpose = ",""Transpose=TRUE"""
                 End If
 
                 If AdxRibbonCheckBox4.Pressed = True Then
@@ -62,7 +62,7 @@ Partial Public Class AddinModule
                 End If
 
                 ' optionalArgs is appended raw: it starts with a comma and carries its own quotes.
-                constructor = "=" & formulaStart & "HistoricalData(""" & tickOrDefault(tick) & """,""" & field & """,""" & startDate & """,""" & endDate & """,""" & frequency & """" & optionalArgs & removeDates & reverse & tpos & removeHeaders & ")" & formulaEnd
+                constructor = "=" & formulaStart & "HistoricalData(""" & tickOrDefault(tick) & """,""" & field & """,""" & startDate & """,""" & endDate & """,""" & frequency & """" & optionalArgs & removeDates & reverse & transpose & removeHeaders & ")" & formulaEnd
             End If
             My.Computer.Clipboard.SetText(constructor)
             ExcelApp.ActiveCell.PasteSpecial(XlPasteType.xlPasteAll, XlPasteSpecialOperation.xlPasteSpecialOperationNone)

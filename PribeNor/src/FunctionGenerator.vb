@@ -7,8 +7,8 @@ Public Class FunctionGenerator
     ''' Each option fragment starts with a comma, so an empty string adds no argument and no stray
     ''' comma.
     ''' </summary>
-    Dim OptionalArgs As String = ""
-    Dim optionalArgs2 As String = ""
+    Dim checklistArgs As String = ""
+    Dim findArgs As String = ""
     Dim rtOpts As String = ""
 
     Private Sub FunctionGenerator_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -35,7 +35,7 @@ Public Class FunctionGenerator
                 AddinModule.CurrentInstance.CopyRealtime(TextBox2.Text, TextBox1.Text, False, rtOpts)
                 AddinModule.CurrentInstance.moveAway(0, 1)
             ElseIf RadioButton2.Checked Then
-                AddinModule.CurrentInstance.HistoricalDataConstructor(TextBox1.Text, TextBox2.Text, DateTimePicker1.Value.ToShortDateString, DateTimePicker2.Value.ToShortDateString, ListBox1.SelectedItem.ToString(), OptionalArgs & optionalArgs2)
+                AddinModule.CurrentInstance.HistoricalDataConstructor(TextBox1.Text, TextBox2.Text, DateTimePicker1.Value.ToShortDateString, DateTimePicker2.Value.ToShortDateString, ListBox1.SelectedItem.ToString(), checklistArgs & findArgs)
             End If
         Catch ex As Exception
 
@@ -57,24 +57,24 @@ Public Class FunctionGenerator
 
     Public Sub historicPreview()
 
-        optionalArgs2 = ""
+        findArgs = ""
 
         ' The radio buttons share GroupBox4, so at most one fragment is set. None leaves it empty.
         If FindAverageButton.Checked = True Then
-            optionalArgs2 = ",""Transformation=Average"""
+            findArgs = ",""Transformation=Average"""
         ElseIf FindHighButton.Checked = True Then
-            optionalArgs2 = ",""Find=High"""
+            findArgs = ",""Find=High"""
         ElseIf FindLowButton.Checked = True Then
-            optionalArgs2 = ",""Find=Low"""
+            findArgs = ",""Find=Low"""
         ElseIf FindStdDevButton.Checked = True Then
-            optionalArgs2 = ",""Transformation=StdDev"""
+            findArgs = ",""Transformation=StdDev"""
         End If
 
         Try
             ' The checklist flags come before the Find or Transformation fragment, e.g.
             ' ,"RemoveDates=TRUE","Find=High". Dates come from TextBox3 and TextBox4, while Create
             ' reads the pickers.
-            previewLabel.Text = "=HistoricalData(""" & TextBox1.Text & """,""" & TextBox2.Text & """,""" & TextBox3.Text & """,""" & TextBox4.Text & """,""" & ListBox1.SelectedItem.ToString() & """" & OptionalArgs + optionalArgs2 & ")"
+            previewLabel.Text = "=HistoricalData(""" & TextBox1.Text & """,""" & TextBox2.Text & """,""" & TextBox3.Text & """,""" & TextBox4.Text & """,""" & ListBox1.SelectedItem.ToString() & """" & checklistArgs + findArgs & ")"
         Catch ex As Exception
 
         End Try
@@ -159,27 +159,27 @@ Public Class FunctionGenerator
     Private Sub CheckedListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CheckedListBox1.SelectedIndexChanged
         ' Rebuilt from scratch on every change, in the list's item order, so no flag is ever
         ' duplicated.
-        OptionalArgs = ""
+        checklistArgs = ""
         Dim i As Object
         For Each i In CheckedListBox1.CheckedItems
             If i = "Remove Date Column" Then
-                OptionalArgs += ",""RemoveDates=TRUE"""
+                checklistArgs += ",""RemoveDates=TRUE"""
             End If
             If i = "Remove Column Headers" Then
-                OptionalArgs += ",""RemoveHeaders=TRUE"""
+                checklistArgs += ",""RemoveHeaders=TRUE"""
             End If
             If i = "Transpose" Then
-                OptionalArgs += ",""Transpose=TRUE"""
+                checklistArgs += ",""Transpose=TRUE"""
             End If
             If i = "Reverse Order" Then
-                OptionalArgs += ",""Reverse=TRUE"""
+                checklistArgs += ",""Reverse=TRUE"""
             End If
         Next i
         historicPreview()
 
     End Sub
 
-    Private Sub RadioButton6_CheckedChanged(sender As Object, e As EventArgs) Handles FindHighButton.CheckedChanged
+    Private Sub FindHighButton_CheckedChanged(sender As Object, e As EventArgs) Handles FindHighButton.CheckedChanged
         historicPreview()
     End Sub
 
