@@ -39,17 +39,20 @@ namespace MelmeTor.Tests
         }
 
         /// <summary>Starts the server, connects each symbol/field pair as topics 0, 1, ... and returns their
-        /// values at the refresh after the first topic left its placeholder; the server is left running.</summary>
+        /// values at the refresh after the topic of the symbol subscribed last left its placeholder (a fetch
+        /// that holds that symbol holds all the others); the server is left running.</summary>
         static string[] Values(IRtdServer server, params string[] pairs)
         {
             Callback callback = Start(server);
-            object first = null;   // connected last: a fetch that holds its symbol holds all the others
-            for (int i = pairs.Length - 2; i >= 0; i -= 2) first = Connect(server, i / 2, pairs[i], pairs[i + 1]);
-            var values = new string[pairs.Length / 2];
+            int topics = pairs.Length / 2;
+            var connected = new object[topics];
+            for (int t = topics - 1; t >= 0; t--) connected[t] = Connect(server, t, pairs[2 * t], pairs[2 * t + 1]);
+            int last = Enumerable.Range(0, topics).First(t => !Enumerable.Range(t + 1, topics - t - 1).Any(u => pairs[2 * u].ToUpper() == pairs[2 * t].ToUpper()));
+            var values = new string[topics];
             bool arrived = false;
             for (DateTime end = DateTime.Now.AddSeconds(60); !arrived && DateTime.Now < end;)
             {
-                arrived = values[0] != null && values[0] != first.ToString();
+                arrived = values[last] != null && values[last] != connected[last].ToString();
                 Thread.Sleep(250);
                 int count = 0;
                 Array data = server.RefreshData(ref count);
