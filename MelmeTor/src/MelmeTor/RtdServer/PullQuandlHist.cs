@@ -18,13 +18,6 @@ namespace MelmeTor.RtdServer
         public static Tuple<object[,], bool> testifQuandlData(string tick, string field, string startDate, string endDate, string frequency)
         {
             string frq = "";
-            // The Quandl frequency suffix is looked up from the frequency text before any '&' or
-            // '_' separator.
-            if (QuandlCodes.frequenciesUserInputted.ContainsKey(frequency.Split('&', '_')[0].ToUpper()))
-            {
-                frq = QuandlCodes.frequenciesUserInputted[frequency.Split('&', '_')[0].ToUpper()];
-                frq = QuandlCodes.frequenciesQuand[frq];
-            }
             char[] delimiterChars = { '&', '_' };
             // A frequency like "M_rdiff" is split into a frequency and a transform. The transform
             // is kept but never added to a request.
@@ -33,6 +26,12 @@ namespace MelmeTor.RtdServer
             frequency = words[0];
             if (words.Length == 2)
                 transfor = words[1];
+            // The Quandl frequency suffix is looked up from the frequency without its transform.
+            if (QuandlCodes.frequenciesUserInputted.ContainsKey(frequency.ToUpper()))
+            {
+                frq = QuandlCodes.frequenciesUserInputted[frequency.ToUpper()];
+                frq = QuandlCodes.frequenciesQuand[frq];
+            }
             bool OKret = false;
             object[,] result = new object[0, 0];
             // This throws on an empty frequency or one that begins with a separator, because
