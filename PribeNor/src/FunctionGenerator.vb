@@ -38,10 +38,11 @@ Public Class FunctionGenerator
                 AddinModule.CurrentInstance.HistoricalDataConstructor(TextBox1.Text, TextBox2.Text, DateTimePicker1.Value.ToShortDateString, DateTimePicker2.Value.ToShortDateString, ListBox1.SelectedItem.ToString(), checklistArgs & findArgs)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            Exit Sub
         End Try
 
-        ' Runs even when the insert threw, because the exception is swallowed above.
+        ' Only reached when the insert did not throw.
         Me.Close()
         Exit Sub
 

@@ -104,12 +104,16 @@ Public Class DialogTests
                 f.RadioButton1.Checked = True
                 f.Button1.PerformClick()
             End Sub)
-        Dim start As String = Nothing, [end] As String = Nothing
-        Opened(Of FunctionGenerator)(Sub() RibbonHost.Click(m, "AdxRibbonButton1787"),
+        Dim start As String = Nothing, [end] As String = Nothing, stayedOpen As Boolean
+        Dim titles = Opened(Of FunctionGenerator)(Sub() RibbonHost.Click(m, "AdxRibbonButton1787"),
             Sub(f)
                 f.TextBox1.Text = "MSFT"
                 f.TextBox2.Text = "Close"
                 f.RadioButton2.Checked = True
+                ' Create with the frequency deselected shows the error and keeps the dialog open.
+                f.ListBox1.ClearSelected()
+                f.Button1.PerformClick()
+                stayedOpen = f.Visible
                 f.ListBox1.SelectedItem = "Monthly"
                 start = f.DateTimePicker1.Value.ToShortDateString()
                 [end] = f.DateTimePicker2.Value.ToShortDateString()
@@ -117,6 +121,8 @@ Public Class DialogTests
             End Sub)
         Assert.Equal("=RealtimeData(""MSFT"",""Last"")", Formula(1, 1))
         Assert.Equal("=HistoricalData(""MSFT"",""Close"",""" & start & """,""" & [end] & """,""Monthly"")", Formula(1, 2))
+        Assert.True(stayedOpen)
+        Assert.Equal(2, titles.Count)
     End Sub
 
     <Fact>
