@@ -56,7 +56,13 @@ public static class RtdHost
         }
         foreach (Server s in servers)
         {
-            s.Rtd.ServerStart(s.Callback);
+            if (s.Rtd.ServerStart(s.Callback) < 1)
+            {
+                // A start below 1 failed: as in Excel, its cells show #N/A and get no ConnectData.
+                s.Topics.ForEach(t => t.Value = "#N/A");
+                s.Settled = true;
+                continue;
+            }
             foreach (Topic t in s.Topics)
             {
                 Array strings = new object[] { t.Symbol, t.Field };

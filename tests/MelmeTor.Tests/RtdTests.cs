@@ -105,6 +105,16 @@ namespace MelmeTor.Tests
         }
 
         [Fact]
+        public void Quotes_SignInCancelled_StartFails()
+        {
+            PortRTFutures.isAuthorized["ISAUTHORIZED"] = false;
+            var timer = new System.Windows.Forms.Timer { Interval = 100, Enabled = true };
+            timer.Tick += (s, e) => Application.OpenForms.OfType<AuthForm>().FirstOrDefault()?.CancelButton.PerformClick();
+            Assert.Equal(0, new RtdQuotes().ServerStart(new Callback()));
+            timer.Dispose();
+        }
+
+        [Fact]
         public void Futures_FieldsOfTwoSymbols()
         {
             var rtd = new RtdFutures();

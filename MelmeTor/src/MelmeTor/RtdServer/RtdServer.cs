@@ -158,6 +158,8 @@ namespace MelmeTor.RtdServer
                         //For Excel
                         this._timer = new Timer(param0 => CallbackObject.UpdateNotify(), (object)null, TimeSpan.Zero, TimeSpan.FromSeconds(6));
                     }
+                    else
+                        return 0;   // not signed in: Excel takes a start below 1 as failed
                 }
             }
             else
