@@ -172,10 +172,7 @@ Partial Public Class AddinModule
         Try
             If Not ExcelApp.ActiveCell.MergeCells Then
                 If ExcelApp.ActiveCell.HasArray Then
-                    ' Unlike the other constructors, this calls Delete rather than Clear. Excel
-                    ' removes the array's cells and shifts neighbouring cells in, instead of only
-                    ' emptying them.
-                    ExcelApp.ActiveCell.CurrentArray.Delete()
+                    ExcelApp.ActiveCell.CurrentArray.Clear()
                 End If
                 ' The field is upper-cased, so =Markets("...") always receives capitals regardless
                 ' of how the caller spelled it.

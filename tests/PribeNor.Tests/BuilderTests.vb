@@ -60,6 +60,12 @@ Public Class BuilderTests
     <Fact>
     Public Sub ArrayIsClearedFirstAndMergedCellSkipped()
         Dim cell = RibbonHost.App.ActiveCell
+        ' The markets buttons clear an array as the others do, leaving the cells around it where
+        ' they are.
+        cell.SetArray(2, 2, "={1}")
+        cell.Offset(2, 0).Formula = "below"
+        Assert.Equal("=Markets(""BASIC MATERIALS"")", ClickFormula("AdxRibbonButton1051"))
+        Assert.Equal("below", CStr(cell.Offset(2, 0).Formula))
         cell.SetArray(2, 2, "={1}")
         Assert.Equal("=MNChains(""RSI Overbought"",""ListType=Stock Screener"")", ClickFormula("AdxRibbonButton1150"))
         Assert.Equal("", CStr(cell.Offset(1, 1).Formula))
