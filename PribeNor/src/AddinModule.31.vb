@@ -100,7 +100,7 @@ Partial Public Class AddinModule
                 If ExcelApp.ActiveCell.HasArray Then
                     ExcelApp.ActiveCell.CurrentArray.Clear()
                 End If
-                ' Only an empty tick builds a formula. The edit box text goes in as typed, without
+                ' A given tick goes in as given. Else the edit box text goes in as typed, without
                 ' the ToUpper used in EstimatesConstructor, and "AAPL" is the default when the box
                 ' is empty.
                 If String.IsNullOrEmpty(tick) Then
@@ -109,6 +109,8 @@ Partial Public Class AddinModule
                     Else
                         constructor = "=ValueAtRisk(""" & AdxRibbonEditBox1.Text & """,""" & startDate & """,""" & endDate & """,""" & confidenceInterval & """,""" & [type] & """)"
                     End If
+                Else
+                    constructor = "=ValueAtRisk(""" & tick & """,""" & startDate & """,""" & endDate & """,""" & confidenceInterval & """,""" & [type] & """)"
                 End If
                 My.Computer.Clipboard.SetText(constructor)
                 ExcelApp.ActiveCell.PasteSpecial(XlPasteType.xlPasteAll, XlPasteSpecialOperation.xlPasteSpecialOperationNone)

@@ -21,6 +21,9 @@ Public Class BuilderTests
         ' A ticker passed by the button beats the edit box.
         m.uiInputEnd = "03/04/2016"
         Assert.Equal("=HistoricalData(""REAL GROSS DOMESTIC PRODUCT"",""USA"",""01/02/2015"",""03/04/2016"",""Yearly"")", ClickFormula("AdxRibbonButton2"))
+        ' So does one passed to the Value at Risk builder.
+        m.valueAtRisk("IBM", "S", "E", ".95", "Historical")
+        Assert.Equal("=ValueAtRisk(""IBM"",""S"",""E"","".95"",""Historical"")", CStr(RibbonHost.App.ActiveCell.Formula))
     End Sub
 
     <Fact>
