@@ -155,10 +155,10 @@ Partial Public Class AddinModule
         ' cell or a busy clipboard.
         Try
             ' Excel will not change one cell of a multi-cell array formula, so the whole array
-            ' holding the active cell is removed first. Without this the paste below fails, and
+            ' holding the active cell is cleared first. Without this the paste below fails, and
             ' the Catch hides the failure.
             If ExcelApp.ActiveCell.HasArray Then
-                ExcelApp.ActiveCell.CurrentArray.Delete()
+                ExcelApp.ActiveCell.CurrentArray.Clear()
             End If
 
             ' The formula travels through the clipboard as text and is pasted into the active
@@ -265,10 +265,10 @@ Partial Public Class AddinModule
         ' or the pasted formula will not parse.
         Dim ticker = vwapwizard.TextBox1.Text
 
-        ' This is the same array removal as in AdxRibbonButton360. This handler has no Try, so a
+        ' This is the same array clearing as in AdxRibbonButton360. This handler has no Try, so a
         ' failure here or in the paste leaves the handler as an exception.
         If ExcelApp.ActiveCell.HasArray Then
-            ExcelApp.ActiveCell.CurrentArray.Delete()
+            ExcelApp.ActiveCell.CurrentArray.Clear()
         End If
 
         ' Example: ticker IBM, both pickers on 4 March 2016 in a US culture, hours 9 and 16,

@@ -63,12 +63,14 @@ Public Class BuilderTests
     <Fact>
     Public Sub ArrayIsClearedFirstAndMergedCellSkipped()
         Dim cell = RibbonHost.App.ActiveCell
-        ' The markets buttons clear an array as the others do, leaving the cells around it where
-        ' they are.
-        cell.SetArray(2, 2, "={1}")
-        cell.Offset(2, 0).Formula = "below"
-        Assert.Equal("=Markets(""BASIC MATERIALS"")", ClickFormula("AdxRibbonButton1051"))
-        Assert.Equal("below", CStr(cell.Offset(2, 0).Formula))
+        ' The markets and implied volatility buttons clear an array as the others do, leaving the
+        ' cells around it where they are.
+        For Each button In {"AdxRibbonButton1051|=Markets(""BASIC MATERIALS"")", "AdxRibbonButton360|=ImpliedVol(""AAPL"",""01/2017"")"}
+            cell.SetArray(2, 2, "={1}")
+            cell.Offset(2, 0).Formula = "below"
+            Assert.Equal(button.Split("|"c)(1), ClickFormula(button.Split("|"c)(0)))
+            Assert.Equal("below", CStr(cell.Offset(2, 0).Formula))
+        Next
         cell.SetArray(2, 2, "={1}")
         Assert.Equal("=MNChains(""RSI Overbought"",""ListType=Stock Screener"")", ClickFormula("AdxRibbonButton1150"))
         Assert.Equal("", CStr(cell.Offset(1, 1).Formula))

@@ -73,6 +73,9 @@ Public Class DialogTests
     <Fact>
     Public Sub VWAPWizard_RefusesEmptyInputs_SuffixFollowsChoice()
         Dim d = Date.Today.ToShortDateString()
+        ' The first paste lands on an array, which is cleared with the cells below left in place.
+        RibbonHost.App(1, 1).SetArray(2, 2, "={1}")
+        RibbonHost.App(3, 1).Formula = "below"
         For Each choice In {"Daily|D", "Intraday (Minutes)|M", "Intraday (Seconds)|S"}
             Dim refused As Boolean
             Opened(Of VWAPWizard)(Sub() RibbonHost.Click(m, "AdxRibbonButton838"),
@@ -89,6 +92,7 @@ Public Class DialogTests
             Assert.True(refused)
             Assert.Equal("=VWAPCalculator(""IBM"",""" & d & " 9:30"",""" & d & " 16:00"" ,""5" & choice.Split("|"c)(1) & """)", Formula(1, 1))
         Next
+        Assert.Equal("below", Formula(3, 1))
         ' Cancel leaves the cell alone.
         RibbonHost.App(1, 1).Formula = ""
         Opened(Of VWAPWizard)(Sub() RibbonHost.Click(m, "AdxRibbonButton838"), Sub(f) f.TextBox1.Text = "IBM")
