@@ -99,9 +99,9 @@ namespace Servers
                 if (cmd == "CE") return;
                 try
                 {
-                    if (cmd == "AP" || cmd == "AM")
+                    if (cmd == "AM")
                     {
-                        signedIn = SignIn(cmd, arg);
+                        signedIn = SignIn(arg);
                         w.WriteLine(signedIn ? cmd + " OK" : cmd + " ER invalid user name or password");
                     }
                     else if (!signedIn) w.WriteLine(cmd + " ER sign in first");
@@ -116,12 +116,12 @@ namespace Servers
             }
         }
 
-        /// <summary>AP sends the password, AM the hash Utils.Encrypt makes of it; both end in ",EXCL".</summary>
-        static bool SignIn(string cmd, string arg)
+        /// <summary>AM sends the hash Utils.Encrypt makes of the password, then ",EXCL".</summary>
+        static bool SignIn(string arg)
         {
             string[] p = arg.Split(',');
             if (p.Length < 2) return false;
-            return Table("users.csv").Skip(1).Any(u => u[0] == p[0] && (cmd == "AP" ? u[1] == p[1] : Utils.Encrypt(u[1]) == p[1]));
+            return Table("users.csv").Skip(1).Any(u => u[0] == p[0] && Utils.Encrypt(u[1]) == p[1]);
         }
 
         /// <summary>"QS SYM|Tvalue|..." from a table whose heading holds the tags; an unknown symbol gets "--" in each.</summary>

@@ -133,7 +133,7 @@ namespace MelmeTor.Tests
         [Fact]
         public void AuthTest()
         {
-            Assert.Equal("AP OK", User.AuthTest(ServersFixture.UserName, ServersFixture.Password));
+            Assert.Equal("AM OK", User.AuthTest(ServersFixture.UserName, ServersFixture.Password));
             Assert.DoesNotContain("OK", User.AuthTest(ServersFixture.UserName, "wrong"));
         }
 

@@ -266,7 +266,7 @@ namespace MelmeTor.RtdServer
             {
                 authClient.Connect(HOST, PORT);
                 CommandStream aStream = new CommandStream(authClient.GetStream(), 5000);
-                aStream.WriteLine(string.Format("AP {0},{1},EXCL", _username, _password));
+                aStream.WriteLine(string.Format("AM {0},{1},EXCL", _username, Utils.Encrypt(_password)));
                 response = aStream.ReadLine();
                 aStream.WriteLine("CE");
                 aStream.Close();
