@@ -3,7 +3,6 @@
 // IRTDUpdateEvent and WorksheetFunction in this namespace itself; they are not repeated here.
 using System;
 using System.Collections.Generic;
-using System.Linq;
 
 namespace Microsoft.Office.Interop.Excel
 {
@@ -38,7 +37,7 @@ namespace Microsoft.Office.Interop.Excel
 
     public class Cell
     {
-        internal readonly Application app;
+        private readonly Application app;
         private object formula = "";
 
         internal Cell(Application app, int row, int col) { this.app = app; Row = row; Column = col; }
@@ -88,18 +87,6 @@ namespace Microsoft.Office.Interop.Excel
                 cell.Formula = "";
                 cell.CurrentArray = null;
             }
-        }
-
-        /// <summary>Removes the array's cells from the sheet: the cells below move up into their
-        /// place, as when Excel's Delete shifts them up.</summary>
-        public void Delete()
-        {
-            Clear();
-            Cell first = Cells[0];
-            int height = Cells.Max(c => c.Row) - first.Row + 1, last = first.app.Cells.Keys.Max(k => k.Item1);
-            foreach (int col in Cells.Select(c => c.Column).Distinct())
-                for (int row = first.Row; row <= last; row++)
-                    first.app[row, col].Formula = first.app[row + height, col].Formula;
         }
     }
 }
